@@ -1,0 +1,10 @@
+' Filters the detail sheet report to one record, setting its selection formula in the form's own
+' Load handler rather than the viewer's.
+Public Class StampaDettaglioArredo
+
+    Private Sub StampaDettaglioArredo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        IdRecordCorr = 244
+        CrystalReportDettaglioArredo1.RecordSelectionFormula = "{qryRecordsDettaglio.tblRecords.idRecord} = " & IdRecordCorr
+
+    End Sub
+End Class
