@@ -64,6 +64,7 @@ CREATE TABLE tblMaterialeInDeposito (idMaterialeInDeposito INTEGER PRIMARY KEY A
 CREATE TABLE tblProfessionisti (idProfessionista INTEGER PRIMARY KEY AUTOINCREMENT, NomeProfessionista TEXT);
 CREATE TABLE tblCitta (idCitta INTEGER PRIMARY KEY AUTOINCREMENT, Citta TEXT);
 CREATE TABLE tblRagioneSociale (idRagioneSociale INTEGER PRIMARY KEY AUTOINCREMENT, RagioneSociale TEXT);
+CREATE TABLE Products (ProductID INTEGER PRIMARY KEY AUTOINCREMENT, ProductName TEXT, QuantityPerUnit TEXT, UnitPrice REAL);
 -- A project with each of its detail rows (or once, with empty detail fields, when it has none).
 CREATE VIEW qryRecordsDettaglio AS SELECT
   r.idRecord AS "tblRecords.idRecord",

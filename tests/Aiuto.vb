@@ -1,0 +1,76 @@
+' What the tests share: a fresh database for each test, the program's forms closed after it, and
+' an answer to the message boxes that the program shows (Risposta), with their texts (Messaggi).
+Imports System.Reflection
+
+Friend Module Aiuto
+
+    Public Messaggi As New List(Of String)
+    Public Risposta As DialogResult = DialogResult.Yes
+    Private WithEvents Orologio As New Timer With {.Interval = 20}
+
+    ''' <summary>
+    ''' Deletes the database beside the program, so that Connessione creates it empty again, and
+    ''' starts answering message boxes.
+    ''' </summary>
+    Public Sub NuovoDatabase()
+        Connessione()
+        IO.File.Delete(ConnString.Substring(ConnString.IndexOf("Data Source=") + 12))
+        Connessione()
+        Messaggi.Clear()
+        Risposta = DialogResult.Yes
+        Orologio.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Closes every form that the test left open, so that the next test gets new ones.
+    ''' </summary>
+    Public Sub ChiudiForme()
+        For Each Forma As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Forma.Dispose()
+        Next
+        For Each Campo In GetType(AlleTec.My.MyProject).GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing).GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
+            Dim Forma As Form = Campo.GetValue(GetType(AlleTec.My.MyProject).GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
+            If Forma IsNot Nothing Then Forma.Dispose()
+        Next
+    End Sub
+
+    Private Sub Orologio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Orologio.Tick
+        For Each Forma As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Forma.GetType().Name = "MessageBoxForm" Then
+                Messaggi.Add(Forma.GetType().GetProperty("UIAMessage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forma))
+                Forma.DialogResult = Risposta
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The rows that a query gives, read straight from the program's database file.
+    ''' </summary>
+    Public Function Righe(ByVal Sql As String, ByVal ParamArray Valori() As Object) As DataTable
+        Dim Tabella As New DataTable
+        Using Collegamento As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ConnString.Substring(ConnString.IndexOf("Data Source=") + 12))
+            Collegamento.Open()
+            Dim Comando As New Mono.Data.Sqlite.SqliteCommand(Sql, Collegamento)
+            For Each Valore In Valori
+                Comando.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = Valore})
+            Next
+            Call New Mono.Data.Sqlite.SqliteDataAdapter(Comando).Fill(Tabella)
+        End Using
+        Return Tabella
+    End Function
+
+    ''' <summary>
+    ''' A click on a control, as the user gives it (also on labels, which have no PerformClick).
+    ''' </summary>
+    Public Sub Clic(ByVal Controllo As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controllo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' The program's default form instances (My.Forms).
+    ''' </summary>
+    Public Function Forme() As AlleTec.My.MyProject.MyForms
+        Return AlleTec.My.MyProject.Forms
+    End Function
+
+End Module
