@@ -1,5 +1,6 @@
 -- The program's database, created empty beside the program when its file is missing.
 -- A project is one row of tblRecords; its furnishings, goods and materials are rows of tblDettaglio.
+-- Numbers are DOUBLE, Access's Double, so that the readers give them back as Double.
 CREATE TABLE tblRecords (
   idRecord INTEGER PRIMARY KEY AUTOINCREMENT,
   NomeProgetto TEXT,
@@ -8,28 +9,28 @@ CREATE TABLE tblRecords (
   Citta TEXT,
   Anagrafica TEXT,
   TipoCalcolo INTEGER DEFAULT 0,
-  DensCarInc REAL DEFAULT 0,
-  CarIncSpecif REAL DEFAULT 0,
-  Frattile REAL DEFAULT 0,
-  Area REAL DEFAULT 0,
-  TotAttivita REAL DEFAULT 0,
-  FattDim REAL DEFAULT 0,
-  FattUtilizzo REAL DEFAULT 0,
-  FattProt1 REAL DEFAULT 1,
-  FattProt2 REAL DEFAULT 1,
-  FattProt3 REAL DEFAULT 1,
-  FattProt4 REAL DEFAULT 1,
-  FattProt5 REAL DEFAULT 1,
-  FattProt6 REAL DEFAULT 1,
-  FattProt7 REAL DEFAULT 1,
-  FattProt8 REAL DEFAULT 1,
-  FattProt9 REAL DEFAULT 1,
-  FattProt10 REAL DEFAULT 1,
-  FattLigneo REAL DEFAULT 0,
-  SuperficieLegno REAL DEFAULT 0,
-  DensCarIncLegno REAL DEFAULT 0,
-  SpessoreLegnoCarb REAL DEFAULT 0,
-  SuperficieLegnoProtetto REAL DEFAULT 0,
+  DensCarInc DOUBLE DEFAULT 0,
+  CarIncSpecif DOUBLE DEFAULT 0,
+  Frattile DOUBLE DEFAULT 0,
+  Area DOUBLE DEFAULT 0,
+  TotAttivita DOUBLE DEFAULT 0,
+  FattDim DOUBLE DEFAULT 0,
+  FattUtilizzo DOUBLE DEFAULT 0,
+  FattProt1 DOUBLE DEFAULT 1,
+  FattProt2 DOUBLE DEFAULT 1,
+  FattProt3 DOUBLE DEFAULT 1,
+  FattProt4 DOUBLE DEFAULT 1,
+  FattProt5 DOUBLE DEFAULT 1,
+  FattProt6 DOUBLE DEFAULT 1,
+  FattProt7 DOUBLE DEFAULT 1,
+  FattProt8 DOUBLE DEFAULT 1,
+  FattProt9 DOUBLE DEFAULT 1,
+  FattProt10 DOUBLE DEFAULT 1,
+  FattLigneo DOUBLE DEFAULT 0,
+  SuperficieLegno DOUBLE DEFAULT 0,
+  DensCarIncLegno DOUBLE DEFAULT 0,
+  SpessoreLegnoCarb DOUBLE DEFAULT 0,
+  SuperficieLegnoProtetto DOUBLE DEFAULT 0,
   TipologiaAttivita TEXT DEFAULT '',
   Superficie TEXT DEFAULT '',
   PresenzaLegno TEXT DEFAULT '',
@@ -42,29 +43,29 @@ CREATE TABLE tblDettaglio (
   idDettaglio INTEGER PRIMARY KEY AUTOINCREMENT,
   idRecord INTEGER REFERENCES tblRecords(idRecord),
   Arredo TEXT,
-  ValorePerPezzo REAL,
-  QtaArredo REAL,
+  ValorePerPezzo DOUBLE,
+  QtaArredo DOUBLE,
   MaterialeInDeposito TEXT,
-  ValorePerM3 REAL,
-  QtaMerce REAL,
-  Imballo REAL,
+  ValorePerM3 DOUBLE,
+  QtaMerce DOUBLE,
+  Imballo DOUBLE,
   Materiale TEXT,
-  ValorePerKg REAL,
-  FattorePsi REAL,
-  FattoreM REAL,
-  QtaMat REAL
+  ValorePerKg DOUBLE,
+  FattorePsi DOUBLE,
+  FattoreM DOUBLE,
+  QtaMat DOUBLE
 );
 CREATE TRIGGER tblRecords_delete AFTER DELETE ON tblRecords BEGIN
   DELETE FROM tblDettaglio WHERE idRecord = OLD.idRecord;
 END;
-CREATE TABLE tblAttivita (idAttivita INTEGER PRIMARY KEY AUTOINCREMENT, Attivita TEXT, ValoreNomCarInc REAL, Descrizione TEXT);
-CREATE TABLE tblArredo (idArredo INTEGER PRIMARY KEY AUTOINCREMENT, Arredo TEXT, ValorePerPezzo REAL);
-CREATE TABLE tblMateriale (IdMateriale INTEGER PRIMARY KEY AUTOINCREMENT, Materiale TEXT, CaricoIncSpecif REAL);
-CREATE TABLE tblMaterialeInDeposito (idMaterialeInDeposito INTEGER PRIMARY KEY AUTOINCREMENT, MaterialeInDeposito TEXT, ValorePerM3 REAL);
+CREATE TABLE tblAttivita (idAttivita INTEGER PRIMARY KEY AUTOINCREMENT, Attivita TEXT, ValoreNomCarInc DOUBLE, Descrizione TEXT);
+CREATE TABLE tblArredo (idArredo INTEGER PRIMARY KEY AUTOINCREMENT, Arredo TEXT, ValorePerPezzo DOUBLE);
+CREATE TABLE tblMateriale (IdMateriale INTEGER PRIMARY KEY AUTOINCREMENT, Materiale TEXT, CaricoIncSpecif DOUBLE);
+CREATE TABLE tblMaterialeInDeposito (idMaterialeInDeposito INTEGER PRIMARY KEY AUTOINCREMENT, MaterialeInDeposito TEXT, ValorePerM3 DOUBLE);
 CREATE TABLE tblProfessionisti (idProfessionista INTEGER PRIMARY KEY AUTOINCREMENT, NomeProfessionista TEXT);
 CREATE TABLE tblCitta (idCitta INTEGER PRIMARY KEY AUTOINCREMENT, Citta TEXT);
 CREATE TABLE tblRagioneSociale (idRagioneSociale INTEGER PRIMARY KEY AUTOINCREMENT, RagioneSociale TEXT);
-CREATE TABLE Products (ProductID INTEGER PRIMARY KEY AUTOINCREMENT, ProductName TEXT, QuantityPerUnit TEXT, UnitPrice REAL);
+CREATE TABLE Products (ProductID INTEGER PRIMARY KEY AUTOINCREMENT, ProductName TEXT, QuantityPerUnit TEXT, UnitPrice DOUBLE);
 -- A project with each of its detail rows (or once, with empty detail fields, when it has none).
 CREATE VIEW qryRecordsDettaglio AS SELECT
   r.idRecord AS "tblRecords.idRecord",

@@ -414,7 +414,19 @@ BadCredentials:
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-
+        ProfCorr = ComboProfessionista.Text
+        CittaCorr = ComboCitta.Text
+        AnagraficaCorr = ComboAnagrafica.Text
+        If ProfCorr <> "" Then Prof_NonInElenco()
+        If CittaCorr <> "" Then Citta_NonInElenco()
+        If AnagraficaCorr <> "" Then Anagrafica_NonInElenco()
+        AggiornaDatiNuovoProgetto()
+        If txtNomeProgetto.Text <> "" Then
+            NomeProgetto = txtNomeProgetto.Text
+            AggiornaRecord("NomeProgetto = ?", NomeProgetto)
+        End If
+        DensitaCarico.Visible = True
+        Me.Visible = False
     End Sub
 
     Private Sub txtNomeProgetto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNomeProgetto.TextChanged

@@ -1,0 +1,105 @@
+<TestFixture>
+Public Class ProgettoTests
+
+    <SetUp>
+    Public Sub Prepara()
+        NuovoDatabase()
+        Progetto = "nuovo"
+    End Sub
+
+    <TearDown>
+    Public Sub Chiudi()
+        ChiudiForme()
+    End Sub
+
+    Private Sub ProgettoSalvato(ByVal Nome As String)
+        Righe("INSERT INTO tblRecords (NomeProgetto, Professionista, Citta, Anagrafica, TipoCalcolo, TipologiaAttivita, Frattile, Area, FattUtilizzo, FattProt3, FattLigneo, PresenzaLegno) VALUES (?, 'Rossi', 'Roma', 'Alfa srl', 1, 'Uffici', 0.8, 120, 1.2, 0.9, 0.7, 'SI')", Nome)
+    End Sub
+
+    <Test>
+    Public Sub NewProjectIsStoredWithItsLookupsAndOpensItsInputForm()
+        Forme.DensitaCarico.Show()
+        Forme.DensitaCarico.RadioButton3.Checked = True
+        Forme.DensitaCarico.cmdNuovo.PerformClick()
+        With Forme.NuovoProgetto
+            .ActiveControl = .txtNomeProgetto
+            .txtNomeProgetto.Text = "Magazzino"
+            .ActiveControl = .ComboProfessionista
+            .ComboProfessionista.Text = "Rossi"
+            .ActiveControl = .ComboCitta
+            .ComboCitta.Text = "Roma"
+            .ActiveControl = .ComboAnagrafica
+            .ComboAnagrafica.Text = "Alfa srl"
+            .ActiveControl = .Button1
+            .Button1.PerformClick()
+        End With
+        Dim Record = Righe("SELECT * FROM tblRecords WHERE NomeProgetto = 'Magazzino' ORDER BY idRecord").Rows(0)
+        Assert.AreEqual({"Rossi", "Roma", "Alfa srl", "3"}, {Record!Professionista, Record!Citta, Record!Anagrafica, Record!TipoCalcolo.ToString()})
+        Assert.AreEqual(1, Righe("SELECT * FROM tblProfessionisti WHERE NomeProfessionista = 'Rossi'").Rows.Count)
+        Assert.AreEqual(1, Righe("SELECT * FROM tblCitta WHERE Citta = 'Roma'").Rows.Count)
+        Assert.AreEqual(1, Righe("SELECT * FROM tblRagioneSociale WHERE RagioneSociale = 'Alfa srl'").Rows.Count)
+        Assert.IsTrue(Forme.ValorePerMateriale.Visible)
+    End Sub
+
+    <Test>
+    Public Sub NewProjectWithoutANameIsRefused()
+        TipoCalcolo = 1
+        Forme.NuovoProgetto.Show()
+        Forme.NuovoProgetto.ComboProfessionista.Text = "Rossi"
+        Forme.NuovoProgetto.Button1.PerformClick()
+        Assert.AreEqual({"Inserire il nome del progetto"}, Messaggi.ToArray())
+        Assert.IsTrue(Forme.NuovoProgetto.Visible)
+        Assert.IsFalse(Forme.ValorePerAttivita.Visible)
+    End Sub
+
+    <Test>
+    Public Sub StoredProjectLoadsIntoItsInputAndFactorForms()
+        ProgettoSalvato("Uffici Via Roma")
+        Forme.CaricaProgetto.Show()
+        Forme.CaricaProgetto.DataGridView1.CurrentCell = Forme.CaricaProgetto.DataGridView1.Item(0, 0)
+        Forme.CaricaProgetto.Button1.PerformClick()
+        Assert.AreEqual("caricato", Progetto)
+        Assert.IsTrue(Forme.ValorePerAttivita.Visible)
+        Assert.AreEqual({"Uffici", "120"}, {Forme.ValorePerAttivita.ComboAttivita.Text, Forme.ValorePerAttivita.txtAreaComp.Text})
+        Assert.IsTrue(Forme.FattoreProtezione.Check3.Checked)
+        Assert.IsFalse(Forme.FattoreProtezione.Check4.Checked)
+        Assert.IsTrue(Forme.FattoreRischio2.RadioButton3.Checked)
+        Assert.IsTrue(Forme.ElementiStrutturaliLigneiEsposti.RadioButton1.Checked)
+        Assert.AreEqual("Modifica il contributo di elementi strutturali lignei", Forme.TotaleFormula.Label14.Text)
+    End Sub
+
+    <Test>
+    Public Sub ProjectIsDeletedAfterConfirmation()
+        ProgettoSalvato("Primo")
+        ProgettoSalvato("Secondo")
+        Forme.CaricaProgetto.Show()
+        Forme.CaricaProgetto.DataGridView1.CurrentCell = Forme.CaricaProgetto.DataGridView1.Item(0, 1)
+        Risposta = DialogResult.No
+        Forme.CaricaProgetto.Button2.PerformClick()
+        Assert.AreEqual(2, Righe("SELECT * FROM tblRecords").Rows.Count)
+        Risposta = DialogResult.Yes
+        Forme.CaricaProgetto.Button2.PerformClick()
+        Assert.AreEqual({"Primo"}, Righe("SELECT NomeProgetto FROM tblRecords").Rows.Cast(Of DataRow).Select(Function(Riga) Riga(0)).ToArray())
+        Assert.AreEqual(1, Forme.CaricaProgetto.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(Riga) Not Riga.IsNewRow))
+    End Sub
+
+    <Test>
+    Public Sub ProjectIsRenamedWithItsNewLookups()
+        ProgettoSalvato("Vecchio nome")
+        IdRecordCorr = Righe("SELECT idRecord FROM tblRecords").Rows(0)(0)
+        TipoCalcolo = 2
+        With Forme.Rinomina_Progetto
+            .Show()
+            .txtNomeProgetto.Text = "Nuovo nome"
+            .ComboProfessionista.Text = "Bianchi"
+            .ComboCitta.Text = "Milano"
+            .ComboAnagrafica.Text = "Beta spa"
+            .Button1.PerformClick()
+        End With
+        Dim Record = Righe("SELECT * FROM tblRecords").Rows(0)
+        Assert.AreEqual({"Nuovo nome", "Bianchi", "Milano", "Beta spa", "2"}, {Record!NomeProgetto, Record!Professionista, Record!Citta, Record!Anagrafica, Record!TipoCalcolo.ToString()})
+        Assert.AreEqual(1, Righe("SELECT * FROM tblProfessionisti WHERE NomeProfessionista = 'Bianchi'").Rows.Count)
+        Assert.IsTrue(Forme.DensitaCarico.Visible)
+    End Sub
+
+End Class
