@@ -58,7 +58,8 @@ CREATE TABLE tblDettaglio (
 CREATE TRIGGER tblRecords_delete AFTER DELETE ON tblRecords BEGIN
   DELETE FROM tblDettaglio WHERE idRecord = OLD.idRecord;
 END;
-CREATE TABLE tblAttivita (idAttivita INTEGER PRIMARY KEY AUTOINCREMENT, Attivita TEXT, ValoreNomCarInc DOUBLE, Descrizione TEXT);
+-- Frattile80, the 80% fractile factor of an activity's load, is 1 for an activity added without one.
+CREATE TABLE tblAttivita (idAttivita INTEGER PRIMARY KEY AUTOINCREMENT, Attivita TEXT, ValoreNomCarInc DOUBLE, Frattile80 DOUBLE DEFAULT 1, Descrizione TEXT);
 CREATE TABLE tblArredo (idArredo INTEGER PRIMARY KEY AUTOINCREMENT, Arredo TEXT, ValorePerPezzo DOUBLE);
 CREATE TABLE tblMateriale (IdMateriale INTEGER PRIMARY KEY AUTOINCREMENT, Materiale TEXT, CaricoIncSpecif DOUBLE);
 CREATE TABLE tblMaterialeInDeposito (idMaterialeInDeposito INTEGER PRIMARY KEY AUTOINCREMENT, MaterialeInDeposito TEXT, ValorePerM3 DOUBLE);

@@ -20,7 +20,7 @@ Public Class AlleTecDataSet
     Inherits TabelleDataSet
     Public ReadOnly tblMateriale As DataTable = Tabella("tblMateriale", "IdMateriale:Int32", "Materiale:String", "CaricoIncSpecif:Double")
     Public ReadOnly tblMaterialeInDeposito As DataTable = Tabella("tblMaterialeInDeposito", "idMaterialeInDeposito:Int32", "MaterialeInDeposito:String", "ValorePerM3:Double")
-    Public ReadOnly tblAttivita As DataTable = Tabella("tblAttivita", "idAttivita:Int32", "Attivita:String", "ValoreNomCarInc:Double", "Descrizione:String")
+    Public ReadOnly tblAttivita As DataTable = Tabella("tblAttivita", "idAttivita:Int32", "Attivita:String", "ValoreNomCarInc:Double", "Frattile80:Double", "Descrizione:String")
     Public ReadOnly tblArredo As DataTable = Tabella("tblArredo", "idArredo:Int32", "Arredo:String", "ValorePerPezzo:Double")
 End Class
 
@@ -87,7 +87,7 @@ Namespace AlleTecDataSetTableAdapters
 
     Public Class tblAttivitaTableAdapter
         Inherits TableAdapterOleDb
-        Protected Overrides ReadOnly Property Selezione As String = "SELECT idAttivita, Attivita, ValoreNomCarInc, Descrizione FROM tblAttivita"
+        Protected Overrides ReadOnly Property Selezione As String = "SELECT idAttivita, Attivita, ValoreNomCarInc, Frattile80, Descrizione FROM tblAttivita"
     End Class
 
     Public Class tblArredoTableAdapter

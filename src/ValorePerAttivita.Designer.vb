@@ -87,15 +87,15 @@ Partial Class ValorePerAttivita
         'ComboAttivita
         '
         Me.ComboAttivita.BackColor = System.Drawing.Color.MistyRose
-        Me.ComboAttivita.DataSource = Me.AlleTecDataSet
-        Me.ComboAttivita.DisplayMember = "tblAttivita.Attivita"
+        Me.ComboAttivita.DataSource = Me.TblAttivitaBindingSource
+        Me.ComboAttivita.DisplayMember = "Attivita"
         Me.ComboAttivita.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboAttivita.FormattingEnabled = True
         Me.ComboAttivita.Location = New System.Drawing.Point(33, 120)
         Me.ComboAttivita.Name = "ComboAttivita"
         Me.ComboAttivita.Size = New System.Drawing.Size(437, 28)
         Me.ComboAttivita.TabIndex = 1
-        Me.ComboAttivita.ValueMember = "tblAttivita.idAttivita"
+        Me.ComboAttivita.ValueMember = "idAttivita"
         '
         'AlleTecDataSet
         '

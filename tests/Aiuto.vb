@@ -1,11 +1,13 @@
 ' What the tests share: a fresh database for each test, the program's forms closed after it, and
-' an answer to the message boxes that the program shows (Risposta), with their texts (Messaggi).
+' an answer to the message boxes that the program shows (Risposta), with their texts (Messaggi),
+' and the texts typed into its input boxes (Immissioni).
 Imports System.Reflection
 
 Friend Module Aiuto
 
     Public Messaggi As New List(Of String)
     Public Risposta As DialogResult = DialogResult.Yes
+    Public Immissioni As New Queue(Of String)
     Private WithEvents Orologio As New Timer With {.Interval = 20}
 
     ''' <summary>
@@ -17,6 +19,7 @@ Friend Module Aiuto
         IO.File.Delete(ConnString.Substring(ConnString.IndexOf("Data Source=") + 12))
         Connessione()
         Messaggi.Clear()
+        Immissioni.Clear()
         Risposta = DialogResult.Yes
         Orologio.Start()
     End Sub
@@ -39,6 +42,10 @@ Friend Module Aiuto
             If Forma.GetType().Name = "MessageBoxForm" Then
                 Messaggi.Add(Forma.GetType().GetProperty("UIAMessage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forma))
                 Forma.DialogResult = Risposta
+            ElseIf Forma.GetType() Is GetType(Form) AndAlso Forma.Modal AndAlso Immissioni.Count > 0 Then
+                ' An InputBox: it gets the next of the texts that the test typed in.
+                Forma.Controls.OfType(Of TextBox).First().Text = Immissioni.Dequeue()
+                Forma.DialogResult = DialogResult.OK
             End If
         Next
     End Sub
