@@ -36,8 +36,8 @@ Public Class TotaleFormula
         Me.Button2.Visible = False
         Me.cmdIndietro.Location = New System.Drawing.Point(12, 195)
         Me.cmdIndietro.Text = "Indietro"
-        Me.Button1.Location = New System.Drawing.Point(352, 195)
-        Me.Button1.Size = New System.Drawing.Size(120, 26)
+        Me.Button1.Location = New System.Drawing.Point(322, 195)
+        Me.Button1.Size = New System.Drawing.Size(150, 26)
         Me.Button1.Text = "Anteprima di stampa"
         Me.ClientSize = New System.Drawing.Size(484, 232)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblFormula, Me.lblTotale, Me.Label14, Me.Label8, Me.Button2, Me.cmdIndietro, Me.Button1})
