@@ -730,4 +730,53 @@ Partial Public Class AnteprimaStampaAttivita
         Me.PerformLayout()
     End Sub
 
+
+
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents Label57 As System.Windows.Forms.Label
+    Public WithEvents lblTipologia As System.Windows.Forms.Label
+    Public WithEvents lblCarIncSpecif As System.Windows.Forms.Label
+    Public WithEvents Label111 As System.Windows.Forms.Label
+    Public WithEvents lblFrattile As System.Windows.Forms.Label
+    Public WithEvents lblArea As System.Windows.Forms.Label
+    Public WithEvents Label114 As System.Windows.Forms.Label
+    Public WithEvents lblSuperficie As System.Windows.Forms.Label
+    Public WithEvents Label116 As System.Windows.Forms.Label
+    Public WithEvents lblDescrClasseRischio2 As System.Windows.Forms.Label
+    Public WithEvents lblClasseRischio2 As System.Windows.Forms.Label
+    Public WithEvents cmdChiudi As System.Windows.Forms.Button
+    Public WithEvents cmdIndietro As System.Windows.Forms.Button
+    Public WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents Label123 As System.Windows.Forms.Label
+    Public WithEvents Label122 As System.Windows.Forms.Label
+    Public WithEvents lblVelCarbLegno As System.Windows.Forms.Label
+    Public WithEvents lblAreaLegno As System.Windows.Forms.Label
+    Public WithEvents lblSIoNO As System.Windows.Forms.Label
+    Public WithEvents Label102 As System.Windows.Forms.Label
+    Public WithEvents Label31 As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents Label62 As System.Windows.Forms.Label
+    Public WithEvents lblLegnoCar As System.Windows.Forms.Label
+    Public WithEvents Label52 As System.Windows.Forms.Label
+    Public WithEvents Label47 As System.Windows.Forms.Label
+    Public WithEvents lblAreaProtetta As System.Windows.Forms.Label
+    Public WithEvents Label58 As System.Windows.Forms.Label
+    Public WithEvents lblClasse As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents Label50 As System.Windows.Forms.Label
+    Public WithEvents Label51 As System.Windows.Forms.Label
+    Public WithEvents Label53 As System.Windows.Forms.Label
 End Class
