@@ -274,9 +274,9 @@ Partial Public Class AnteprimaStampaMateriali
         e.Graphics.DrawString("Progetto: ", arial1, Brushes.Black, 30, 98) 'stampa il testo
         e.Graphics.DrawLine(Pens.Black, 30, 115, 780, 115) '  disegna la linea
 
-        ' The project name is read from column 0 of the row at index 1 of the project dataset, the
+        ' The project name is read from column 0 of the first row of the project dataset, the
         ' same row used for every footer field.
-        n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(0)
+        n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(0)
         e.Graphics.DrawString(n, arial4, Brushes.Black, 100, 98)
 
         e.Graphics.DrawString("Elenco di materiali inseriti nella sommatoria", arial2, Brushes.Black, 200, 130)
@@ -343,12 +343,12 @@ Partial Public Class AnteprimaStampaMateriali
                     ' City and date are drawn at the bottom left. The comma sits just after the
                     ' measured width of the city name, and the date follows 15 pixels further
                     ' right.
-                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(1)
+                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(1)
                     e.Graphics.DrawString(n, arial1, Brushes.Black, 50, 1050)
                     Dim asize2 As Size = TextRenderer.MeasureText(n, arial1)
                     Dim awidth2 As Integer = asize2.Width
                     e.Graphics.DrawString(",", arial1, Brushes.Black, awidth2 + 45, 1050)
-                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(2)
+                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(2)
                     e.Graphics.DrawString(n, arial1, Brushes.Black, awidth2 + 60, 1050)
 
                     'utilizzo width per calcolarmi centro testo
@@ -356,7 +356,7 @@ Partial Public Class AnteprimaStampaMateriali
                     Dim asize As Size = TextRenderer.MeasureText("il professionista", arial1)
                     Dim awidth As Integer = asize.Width
                     Dim amp As Double
-                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(3)
+                    n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(3)
                     Dim asize1 As Size = TextRenderer.MeasureText(n, arial4_12)
                     Dim awidth1 As Integer = asize1.Width
 
@@ -376,7 +376,7 @@ Partial Public Class AnteprimaStampaMateriali
         ' list has ended.
         e.Graphics.DrawLine(Pens.Black, 20, 1090, 800, 1090)
 
-        n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(4)
+        n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(4)
         e.Graphics.DrawString(n, arial4_10, Brushes.Black, 20, 1090)
 
         ' Each page increments pagina before printing it, so numbering starts at 1 after the reset

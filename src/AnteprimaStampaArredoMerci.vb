@@ -4,7 +4,7 @@
 ' button shows the print dialog and then the preview, BeginPrint resets the shared counters i and
 ' pagina, and each PrintPage call continues from where i stopped on the previous page. The page
 ' handler treats furniture and goods as one running index, using J to shift into the goods table,
-' and reads the project header and footer from the second row of the project-data table.
+' and reads the project header and footer from the first row of the project-data table.
 
 ' Declares the state of a Windows Forms print-preview form: a constructor that builds the
 ' controls, a Dispose override that releases the component container, and the labels, buttons,
@@ -350,7 +350,7 @@ Partial Public Class AnteprimaStampaArredoMerci
 
         e.Graphics.DrawString("Progetto: ", fDett3, Brushes.Black, 30, 98)
         e.Graphics.DrawLine(Pens.Black, 30, 115, 780, 115)
-        sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(0)
+        sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(0)
         e.Graphics.DrawString(sData, fDett5, Brushes.Black, 100, 98)
         e.Graphics.DrawString("Elenco di arredi e/o merci in deposito inseriti nella sommatoria", fDett2, Brushes.Black, 120, 130)
 
@@ -405,7 +405,7 @@ Partial Public Class AnteprimaStampaArredoMerci
                 e.HasMorePages = True : IntMerce = False
             Else : e.HasMorePages = False
                 If IntMerce = False Then
-                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(1)
+                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(1)
                     e.Graphics.DrawString(sData, fDett3, Brushes.Black, 50, 1050)
                     Dim myStringSize As Size = TextRenderer.MeasureText(sData, fDett3)
                     Dim Lenght1 As Integer = myStringSize.Width
@@ -413,12 +413,12 @@ Partial Public Class AnteprimaStampaArredoMerci
                     ' date at 60 + that width; a 80-unit-wide city puts the comma at 125 and the
                     ' date at 140.
                     e.Graphics.DrawString(",", fDett3, Brushes.Black, 45 + Lenght1, 1050)
-                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(2)
+                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(2)
                     e.Graphics.DrawString(sData, fDett3, Brushes.Black, 60 + Lenght1, 1050)
                     e.Graphics.DrawString("Il professionista", fDett3, Brushes.Black, 600, 1025)
                     Dim myStringSize1 As Size = TextRenderer.MeasureText("il professionista", fDett3)
                     Dim Lenght2 As Integer = myStringSize1.Width
-                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(3)
+                    sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(3)
                     Dim myStringSize2 As Size = TextRenderer.MeasureText(sData, Fdett8)
                     Dim Lenght3 As Integer = myStringSize2.Width
                     ' Centres the name under the "Il professionista" caption drawn at x = 600.
@@ -437,7 +437,7 @@ Partial Public Class AnteprimaStampaArredoMerci
         e.Graphics.DrawLine(Pens.Black, 20, 1090, 800, 1090)
 
 
-        sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(1).Item(4)
+        sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(4)
         e.Graphics.DrawString(sData, fDett7, Brushes.Black, 20, 1090)
 
         ' pagina counts PrintPage calls since BeginPrint, so the first page prints as "Pagina 1".

@@ -3,7 +3,6 @@
 Public Class StampaDettaglioArredo
 
     Private Sub StampaDettaglioArredo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        IdRecordCorr = 244
         CrystalReportDettaglioArredo1.RecordSelectionFormula = "{qryRecordsDettaglio.tblRecords.idRecord} = " & IdRecordCorr
 
     End Sub
