@@ -67,6 +67,21 @@ Friend Module Aiuto
     End Function
 
     ''' <summary>
+    ''' A stored project of the given calculation type, with its detail rows ("(columns) VALUES
+    ''' (@id, ...)"), chosen as the current one as NuovoProgetto and CaricaProgetto leave it.
+    ''' </summary>
+    Public Sub ProgettoCorrente(ByVal Tipo As Integer, ByVal ParamArray Dettagli() As String)
+        Righe("INSERT INTO tblRecords (NomeProgetto, DataProgetto, Professionista, Citta, Anagrafica, TipoCalcolo) VALUES ('Prova', '24/12/2026', 'Rossi', 'Roma', 'Alfa srl', ?)", Tipo)
+        IdRecordCorr = Righe("SELECT MAX(idRecord) FROM tblRecords").Rows(0)(0)
+        For Each Dettaglio In Dettagli
+            Righe("INSERT INTO tblDettaglio " & Dettaglio.Replace("@id", IdRecordCorr))
+        Next
+        NomeProgetto = "Prova"
+        TipoCalcolo = Tipo
+        SceltaForm = Tipo
+    End Sub
+
+    ''' <summary>
     ''' A click on a control, as the user gives it (also on labels, which have no PerformClick).
     ''' </summary>
     Public Sub Clic(ByVal Controllo As Control)

@@ -14,15 +14,6 @@ Public Class CalcoloTests
         ChiudiForme()
     End Sub
 
-    ' A stored project of the given calculation type, as NuovoProgetto leaves it.
-    Private Sub ProgettoNuovo(ByVal Tipo As Integer)
-        Righe("INSERT INTO tblRecords (NomeProgetto, Professionista, Citta, Anagrafica, TipoCalcolo) VALUES ('Prova', 'Rossi', 'Roma', 'Alfa srl', ?)", Tipo)
-        IdRecordCorr = Righe("SELECT MAX(idRecord) FROM tblRecords").Rows(0)(0)
-        NomeProgetto = "Prova"
-        TipoCalcolo = Tipo
-        SceltaForm = Tipo
-    End Sub
-
     Private Function Record() As DataRow
         Return Righe("SELECT * FROM tblRecords WHERE idRecord = ?", IdRecordCorr).Rows(0)
     End Function
@@ -30,7 +21,7 @@ Public Class CalcoloTests
     <Test>
     Public Sub ActivityLoadIsTheNominalValueTimesTheFractileAndIsStored()
         Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Uffici', 400, 1.2)")
-        ProgettoNuovo(1)
+        ProgettoCorrente(1)
         With Forme.ValorePerAttivita
             .Show()
             .ComboAttivita.SelectedIndex = -1
@@ -66,7 +57,7 @@ Public Class CalcoloTests
     Public Sub FurnishingsAndGoodsDensityFollowsTheirRows()
         Righe("INSERT INTO tblArredo (Arredo, ValorePerPezzo) VALUES ('Scrivania', 10)")
         Righe("INSERT INTO tblMaterialeInDeposito (MaterialeInDeposito, ValorePerM3) VALUES ('Carta', 100)")
-        ProgettoNuovo(2)
+        ProgettoCorrente(2)
         With Forme.ValorePerArredo
             .Show()
             .txtAreaComp.Text = "10"
@@ -97,7 +88,7 @@ Public Class CalcoloTests
     Public Sub MaterialsDensityFollowsTheirRows()
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Legno', 20)")
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Carta', 10)")
-        ProgettoNuovo(3)
+        ProgettoCorrente(3)
         With Forme.ValorePerMateriale
             .Show()
             .txtAreaComp.Text = "25"
@@ -122,7 +113,7 @@ Public Class CalcoloTests
 
     <Test>
     Public Sub InputFormsRefuseAnEmptyField()
-        ProgettoNuovo(3)
+        ProgettoCorrente(3)
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Legno', 20)")
         With Forme.ValorePerMateriale
             .Show()
@@ -157,7 +148,7 @@ Public Class CalcoloTests
 
     <Test>
     Public Sub ProtectionFactorIsTheProductOfTheCheckedMeasuresAndIsStored()
-        ProgettoNuovo(1)
+        ProgettoCorrente(1)
         With Forme.FattoreProtezione
             .Show()
             .Check1.Checked = True
@@ -171,7 +162,7 @@ Public Class CalcoloTests
 
     <Test>
     Public Sub TotalIsTheDensityTimesTheFactorsWithItsClass()
-        ProgettoNuovo(1)
+        ProgettoCorrente(1)
         DensCarInc = 300
         TotFattProt = 0.9
         FattDim = 1.2
@@ -188,7 +179,7 @@ Public Class CalcoloTests
 
     <Test>
     Public Sub TimberElementsAddTheirLoadToTheTotal()
-        ProgettoNuovo(1)
+        ProgettoCorrente(1)
         Area = 100
         DensCarInc = 400
         TotFattProt = 1

@@ -18,17 +18,6 @@ Public Class StampaTests
         ChiudiForme()
     End Sub
 
-    ' A stored project with its detail rows, chosen as the current one.
-    Private Sub ProgettoSalvato(ByVal Tipo As Integer, ByVal ParamArray Dettagli() As String)
-        Righe("INSERT INTO tblRecords (NomeProgetto, DataProgetto, Professionista, Citta, Anagrafica, TipoCalcolo) VALUES ('Deposito', '24/12/2026', 'Rossi', 'Roma', 'Alfa srl', ?)", Tipo)
-        IdRecordCorr = Righe("SELECT MAX(idRecord) FROM tblRecords").Rows(0)(0)
-        For Each Dettaglio In Dettagli
-            Righe("INSERT INTO tblDettaglio " & Dettaglio.Replace("@id", IdRecordCorr))
-        Next
-        TipoCalcolo = Tipo
-        SceltaForm = Tipo
-    End Sub
-
     ' The pages that a preview's document draws, each on an image, as PrintDocument.Print does
     ' (which wants an installed printer, and there is none here).
     Private Function Pagine(ByVal Documento As PrintDocument) As Integer
@@ -46,7 +35,7 @@ Public Class StampaTests
 
     <Test>
     Public Sub ActivityPreviewShowsTheTotalAndOpensItsReport()
-        ProgettoSalvato(1)
+        ProgettoCorrente(1)
         TipologiaAttivita = "Uffici"
         Forme.TotaleFormula.Show()
         Forme.TotaleFormula.Button1.PerformClick()
@@ -62,7 +51,7 @@ Public Class StampaTests
 
     <Test>
     Public Sub FurnishingsPreviewShowsTheRowsAndPrintsThem()
-        ProgettoSalvato(2, "(idRecord, Arredo, ValorePerPezzo, QtaArredo) VALUES (@id, 'Scrivania', 10, 5)",
+        ProgettoCorrente(2, "(idRecord, Arredo, ValorePerPezzo, QtaArredo) VALUES (@id, 'Scrivania', 10, 5)",
                         "(idRecord, MaterialeInDeposito, ValorePerM3, QtaMerce, Imballo) VALUES (@id, 'Carta', 100, 2, 1.1)")
         Forme.TotaleFormula.Show()
         Forme.TotaleFormula.Button1.PerformClick()
@@ -80,7 +69,7 @@ Public Class StampaTests
 
     <Test>
     Public Sub MaterialsPreviewShowsTheRowsAndPrintsThemOnAsManyPagesAsTheyNeed()
-        ProgettoSalvato(3, Enumerable.Range(1, 40).Select(Function(N) "(idRecord, Materiale, ValorePerKg, QtaMat, FattorePsi, FattoreM) VALUES (@id, 'Legno " & N & "', 18, 10, 1, 1)").ToArray())
+        ProgettoCorrente(3, Enumerable.Range(1, 40).Select(Function(N) "(idRecord, Materiale, ValorePerKg, QtaMat, FattorePsi, FattoreM) VALUES (@id, 'Legno " & N & "', 18, 10, 1, 1)").ToArray())
         Forme.TotaleFormula.Show()
         Forme.TotaleFormula.Button1.PerformClick()
         With Forme.AnteprimaStampaMateriali
