@@ -3,7 +3,9 @@
 ' members that the program calls. Jet SQL forms are carried to SQLite by general rules:
 ' "Delete * FROM" and "Delete(t.c)FROM", parenthesised table names after FROM, @name and ?
 ' parameters bound by position, and columns of the saved queries (views) named through their
-' base tables, such as tblRecords.idRecord.
+' base tables, such as tblRecords.idRecord. As in Jet, a numeric column takes a text value that
+' is a number in the current culture as that number, and refuses any other text.
+Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
@@ -75,7 +77,7 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        Private Shared ReadOnly ViewColumns As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
+        Private Shared ReadOnly TableColumns As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
 
         ' Carries a Jet statement to SQLite. Quoted literals are left as they are.
         Friend Function SqliteText() As String
@@ -92,33 +94,66 @@ Namespace Global.System.Data.OleDb
                 If views.Count > 0 Then
                     Dim columns = ColumnsOf(views(0))
                     s = Regex.Replace(s, "\b([A-Za-z_]\w*)\.([A-Za-z_]\w*)\b",
-                        Function(m) If(columns.Contains(m.Value, StringComparer.OrdinalIgnoreCase), """" & m.Value & """", m.Groups(2).Value))
+                        Function(m) If(columns.ContainsKey(m.Value), """" & m.Value & """", m.Groups(2).Value))
                 End If
                 parts(i) = s
             Next
             Return String.Join("", parts)
         End Function
 
-        Private Function ColumnsOf(ByVal view As String) As List(Of String)
-            Dim key = Connection.ConnectionString & "|" & view
-            If Not ViewColumns.ContainsKey(key) Then
-                Dim columns As New List(Of String)
-                Using c As New SqliteCommand("PRAGMA table_info(""" & view & """)", Connection.Sqlite)
+        ' The columns of a table or view, each with its declared type.
+        Private Function ColumnsOf(ByVal table As String) As Dictionary(Of String, String)
+            Dim key = Connection.ConnectionString & "|" & table
+            If Not TableColumns.ContainsKey(key) Then
+                Dim columns As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                Using c As New SqliteCommand("PRAGMA table_info(""" & table & """)", Connection.Sqlite)
                     Using r = c.ExecuteReader()
                         While r.Read()
-                            columns.Add(r.GetString(1))
+                            columns(r.GetString(1)) = r.GetString(2)
                         End While
                     End Using
                 End Using
-                ViewColumns(key) = columns
+                TableColumns(key) = columns
             End If
-            Return ViewColumns(key)
+            Return TableColumns(key)
+        End Function
+
+        ' The column that each ? gives its value to: the one at its place in an INSERT's lists, or
+        ' the one named before "= ?" (Nothing where there is none). Quoted literals are blanked.
+        Private Shared Function ParameterColumns(ByVal masked As String) As List(Of String)
+            Dim columns As New List(Of String)
+            Dim insert = Regex.Match(masked, "INSERT\s+INTO\s+\S+?\s*\(([^)]*)\)\s*VALUES\s*\(([^)]*)\)", RegexOptions.IgnoreCase)
+            If insert.Success Then
+                Dim names = insert.Groups(1).Value.Split(","c)
+                Dim values = insert.Groups(2).Value.Split(","c)
+                For i = 0 To Math.Min(names.Length, values.Length) - 1
+                    If values(i).Trim() = "?" Then columns.Add(names(i).Trim().Trim(""""c))
+                Next
+            Else
+                For Each m As Match In Regex.Matches(masked, "(?:""?([\w.]+)""?\s*=\s*)?\?")
+                    columns.Add(If(m.Groups(1).Success, m.Groups(1).Value, Nothing))
+                Next
+            End If
+            Return columns
         End Function
 
         Friend Function SqliteCommand() As SqliteCommand
             Dim c As New SqliteCommand(SqliteText(), Connection.Sqlite)
-            For Each p In Parameters
-                c.Parameters.Add(New SqliteParameter With {.Value = p.Value})
+            Dim masked = Regex.Replace(c.CommandText, "'(?:[^']|'')*'", "''")
+            Dim table = Regex.Match(masked, "\b(?:INTO|UPDATE|FROM)\s+""?(\w+)", RegexOptions.IgnoreCase).Groups(1).Value
+            Dim columns = ParameterColumns(masked)
+            For i = 0 To Parameters.Count - 1
+                Dim value = Parameters(i).Value
+                Dim type As String = Nothing
+                If TypeOf value Is String AndAlso i < columns.Count AndAlso columns(i) IsNot Nothing AndAlso
+                        ColumnsOf(table).TryGetValue(columns(i), type) AndAlso Regex.IsMatch(type, "INT|REAL|DOUB", RegexOptions.IgnoreCase) Then
+                    Dim number As Double
+                    If Not Double.TryParse(value, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.CurrentCulture, number) Then
+                        Throw New InvalidCastException("Data type mismatch: '" & value & "' is no number for the column " & columns(i))
+                    End If
+                    value = number
+                End If
+                c.Parameters.Add(New SqliteParameter With {.Value = value})
             Next
             Return c
         End Function

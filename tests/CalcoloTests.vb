@@ -112,6 +112,36 @@ Public Class CalcoloTests
     End Sub
 
     <Test>
+    Public Sub MaterialTypedWithDecimalCommasCountsWithItsFactors()
+        ProgettoCorrente(3)
+        With Forme.ValorePerMateriale
+            .Show()
+            Immissioni.Enqueue("Carta")
+            Immissioni.Enqueue("17,5")
+            .cmdAggAttivitaAlDB.PerformClick()
+            .txtAreaComp.Text = "10"
+            .ComboMat.SelectedIndex = -1
+            .ComboMat.SelectedIndex = 0
+            .txtQta.Text = "100"
+            .FattorePsi.Text = "0,85"
+            .FattoreM.Text = "0,8"
+            .Button2.PerformClick()
+            ' 17,5 MJ/kg x 100 kg x 0,85 x 0,8 = 1.190 MJ over 10 m2
+            Assert.AreEqual(Format(119, "#,##0.00"), .Valoreqf.Text)
+        End With
+    End Sub
+
+    <Test>
+    Public Sub CatalogueValueThatIsNoNumberIsRefused()
+        Forme.ValorePerArredo.Show()
+        Immissioni.Enqueue("Sedia")
+        Immissioni.Enqueue("abc")
+        Forme.ValorePerArredo.cmdAggAttivitaAlDB.PerformClick()
+        Assert.AreEqual({"Errore: il campo Attività e/o il campo Valore nominale del carico d'incendio sono vuoti"}, Messaggi.ToArray())
+        Assert.AreEqual(0, Righe("SELECT * FROM tblArredo").Rows.Count)
+    End Sub
+
+    <Test>
     Public Sub InputFormsRefuseAnEmptyField()
         ProgettoCorrente(3)
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Legno', 20)")
