@@ -134,9 +134,9 @@ Module Funzioni
                     ' stands in the module; the row's DensCarInc column is not read in this case.
                     ValorePerAttivita.Valoreqf.Text = Format(DensCarInc, "#,##0.00")
                     ' The bang syntax reads the column through the reader's default indexer; only
-                    ' this case fills the activity and fractile combo boxes.
+                    ' this case fills the activity combo and the fractile box.
                     ValorePerAttivita.ComboAttivita.Text = dbReader!TipologiaAttivita
-                    ValorePerAttivita.ComboFrattile.Text = dbReader!Frattile
+                    ValorePerAttivita.txtFrattile.Text = dbReader!Frattile
                     ValorePerAttivita.txtAreaComp.Text = dbReader!Area
                     FattUtilizzo = dbReader!FattUtilizzo
 

@@ -61,7 +61,7 @@ Public Class ValorePerAttivita
     Private Sub ComboAttivita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboAttivita.SelectedIndexChanged
         On Error GoTo L1
         If ComboAttivita.Text = "" Then Exit Sub
-        ComboFrattile.Text = ""
+        txtFrattile.Text = ""
         ' The value is set before the fractile because txtFrattile_TextChanged multiplies by
         ' txtValoreMJm2 and clears itself when that box holds no number.
         txtValoreMJm2.Text = CStr(ComboAttivita.SelectedItem("ValoreNomCarInc"))
@@ -111,16 +111,16 @@ L1:
     End Sub
 
     ''' <summary>
-    ''' Recomputes totAttivita only when ComboFrattile also holds text, then normalises the box. Val
+    ''' Recomputes totAttivita only when txtFrattile also holds text, then normalises the box. Val
     ''' reads up to the first character it cannot use and takes a period as the decimal sign, so
     ''' empty text or 'abc' becomes '0', '0.5' is blanked, and '12,5' counts as 12 and is kept.
     ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMJm2.TextChanged
         On Error GoTo L1
-        If Me.ComboFrattile.Text <> "" And Me.txtValoreMJm2.Text <> "" Then
+        If Me.txtFrattile.Text <> "" And Me.txtValoreMJm2.Text <> "" Then
             ' If CType cannot convert either text, execution jumps to L1, which blanks the value
             ' box.
-            totAttivita = CInt(CType(Me.txtValoreMJm2.Text, Double) * CType(Me.ComboFrattile.Text, Double))
+            totAttivita = CInt(CType(Me.txtValoreMJm2.Text, Double) * CType(Me.txtFrattile.Text, Double))
             Me.Valoreqf.Text = Format(totAttivita, "#,##0.00")
         End If
 
