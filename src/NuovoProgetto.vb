@@ -333,6 +333,8 @@ L1:
             ' Refills tblRecords on CaricaProgetto so its record list includes the values just
             ' written.
             CaricaProgetto.TblRecordsTableAdapter.Fill(CaricaProgetto.DataSet51.tblRecords)
+            ' Closing validates the children again; the name box must not store the project twice.
+            txtNomeProgetto.CausesValidation = False
             Me.Close()
         End If
     End Sub

@@ -425,6 +425,7 @@ BadCredentials:
             NomeProgetto = txtNomeProgetto.Text
             AggiornaRecord("NomeProgetto = ?", NomeProgetto)
         End If
+        CaricaProgetto.TblRecordsTableAdapter.Fill(CaricaProgetto.DataSet51.tblRecords)
         DensitaCarico.Visible = True
         Me.Visible = False
     End Sub

@@ -42,6 +42,35 @@ Public Class ProgettoTests
     End Sub
 
     <Test>
+    Public Sub NewActivityProjectLeavesOneRecordThatLoadsBack()
+        Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Uffici', 400, 1)")
+        Forme.DensitaCarico.Show()
+        Forme.DensitaCarico.RadioButton1.Checked = True
+        Forme.DensitaCarico.cmdNuovo.PerformClick()
+        With Forme.NuovoProgetto
+            .ActiveControl = .txtNomeProgetto
+            .txtNomeProgetto.Text = "Capannone Alfa"
+            .ActiveControl = .ComboProfessionista
+            .ComboProfessionista.Text = "Rossi"
+            .ComboCitta.Text = "Roma"
+            .ComboAnagrafica.Text = "Alfa srl"
+            .Button1.PerformClick()
+        End With
+        With Forme.ValorePerAttivita
+            .ComboAttivita.SelectedIndex = -1
+            .ComboAttivita.SelectedIndex = 0
+            .txtAreaComp.Text = "600"
+            .cmdAvanti.PerformClick()
+        End With
+        Assert.AreEqual(1, Righe("SELECT * FROM tblRecords").Rows.Count)
+        ChiudiForme()
+        Forme.CaricaProgetto.Show()
+        Forme.CaricaProgetto.DataGridView1.CurrentCell = Forme.CaricaProgetto.DataGridView1.Item(0, 0)
+        Forme.CaricaProgetto.Button1.PerformClick()
+        Assert.AreEqual({"Uffici", "600"}, {Forme.ValorePerAttivita.ComboAttivita.Text, Forme.ValorePerAttivita.txtAreaComp.Text})
+    End Sub
+
+    <Test>
     Public Sub NewProjectWithoutANameIsRefused()
         TipoCalcolo = 1
         Forme.NuovoProgetto.Show()
@@ -88,6 +117,7 @@ Public Class ProgettoTests
         ProgettoSalvato("Vecchio nome")
         IdRecordCorr = Righe("SELECT idRecord FROM tblRecords").Rows(0)(0)
         TipoCalcolo = 2
+        Forme.CaricaProgetto.Show()
         With Forme.Rinomina_Progetto
             .Show()
             .txtNomeProgetto.Text = "Nuovo nome"
@@ -100,6 +130,7 @@ Public Class ProgettoTests
         Assert.AreEqual({"Nuovo nome", "Bianchi", "Milano", "Beta spa", "2"}, {Record!NomeProgetto, Record!Professionista, Record!Citta, Record!Anagrafica, Record!TipoCalcolo.ToString()})
         Assert.AreEqual(1, Righe("SELECT * FROM tblProfessionisti WHERE NomeProfessionista = 'Bianchi'").Rows.Count)
         Assert.IsTrue(Forme.DensitaCarico.Visible)
+        Assert.AreEqual("Nuovo nome", Forme.CaricaProgetto.DataGridView1.Item(1, 0).Value)
     End Sub
 
 End Class
