@@ -34,6 +34,20 @@ Public Class CalcoloTests
     End Sub
 
     <Test>
+    Public Sub EachActivityShowsItsOwnLoadAlsoWithTheSameFractile()
+        Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Deposito carta', 1200, 1)")
+        Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Uffici', 420, 1)")
+        With Forme.ValorePerAttivita
+            .Show()
+            .ComboAttivita.SelectedIndex = 0
+            .ComboAttivita.SelectedIndex = 1
+            Assert.AreEqual(Format(420, "#,##0.00"), .Valoreqf.Text)
+            .txtValoreMJm2.Text = "1000"
+            Assert.AreEqual(Format(1000, "#,##0.00"), .Valoreqf.Text)
+        End With
+    End Sub
+
+    <Test>
     Public Sub ActivitiesAreAddedToTheListAndDeletedFromIt()
         Forme.ValorePerAttivita.Show()
         Immissioni.Enqueue("Biblioteche")

@@ -13,7 +13,7 @@ Public Class ProgettoTests
     End Sub
 
     Private Sub ProgettoSalvato(ByVal Nome As String)
-        Righe("INSERT INTO tblRecords (NomeProgetto, Professionista, Citta, Anagrafica, TipoCalcolo, TipologiaAttivita, Frattile, Area, FattUtilizzo, FattProt3, FattLigneo, PresenzaLegno) VALUES (?, 'Rossi', 'Roma', 'Alfa srl', 1, 'Uffici', 0.8, 120, 1.2, 0.9, 0.7, 'SI')", Nome)
+        Righe("INSERT INTO tblRecords (NomeProgetto, Professionista, Citta, Anagrafica, TipoCalcolo, TipologiaAttivita, DensCarInc, Frattile, Area, FattUtilizzo, FattProt3, FattLigneo, PresenzaLegno) VALUES (?, 'Rossi', 'Roma', 'Alfa srl', 1, 'Uffici', 480, 1.2, 120, 1.2, 0.9, 0.7, 'SI')", Nome)
     End Sub
 
     <Test>
@@ -83,18 +83,25 @@ Public Class ProgettoTests
 
     <Test>
     Public Sub StoredProjectLoadsIntoItsInputAndFactorForms()
+        Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Uffici', 400, 1)")
         ProgettoSalvato("Uffici Via Roma")
         Forme.CaricaProgetto.Show()
         Forme.CaricaProgetto.DataGridView1.CurrentCell = Forme.CaricaProgetto.DataGridView1.Item(0, 0)
         Forme.CaricaProgetto.Button1.PerformClick()
         Assert.AreEqual("caricato", Progetto)
         Assert.IsTrue(Forme.ValorePerAttivita.Visible)
-        Assert.AreEqual({"Uffici", "120"}, {Forme.ValorePerAttivita.ComboAttivita.Text, Forme.ValorePerAttivita.txtAreaComp.Text})
+        With Forme.ValorePerAttivita
+            ' The stored fractile 1,2, not the catalogue's 1: 400 x 1,2
+            Assert.AreEqual({"Uffici", "120", "1,2", Format(480, "#,##0.00")}, {.ComboAttivita.Text, .txtAreaComp.Text, .txtFrattile.Text, .Valoreqf.Text})
+        End With
         Assert.IsTrue(Forme.FattoreProtezione.Check3.Checked)
         Assert.IsFalse(Forme.FattoreProtezione.Check4.Checked)
         Assert.IsTrue(Forme.FattoreRischio2.RadioButton3.Checked)
         Assert.IsTrue(Forme.ElementiStrutturaliLigneiEsposti.RadioButton1.Checked)
         Assert.AreEqual("Modifica il contributo di elementi strutturali lignei", Forme.TotaleFormula.Label14.Text)
+        Forme.ValorePerAttivita.cmdAvanti.PerformClick()
+        Dim Record = Righe("SELECT * FROM tblRecords").Rows(0)
+        Assert.AreEqual({480.0, 1.2}, {Record!DensCarInc, Record!Frattile})
     End Sub
 
     <Test>
