@@ -102,10 +102,11 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' DensCarInc is SubDensCarInc over the area (0 while no area is given), shown on the input
-    ''' form of the calculation type.
+    ''' DensCarInc is the load of the current record's detail rows over the area (0 while no area
+    ''' is given), shown on the input form of the calculation type.
     ''' </summary>
     Public Sub CalcoloDensCarIncArea()
+        CalcoloDensCarInc()
         If Area > 0 Then
             DensCarInc = SubDensCarInc / Area
         Else

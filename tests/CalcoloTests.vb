@@ -99,6 +99,17 @@ Public Class CalcoloTests
     End Sub
 
     <Test>
+    Public Sub ReloadedFurnishingsProjectSpreadsItsRowsOverTheNewArea()
+        ProgettoCorrente(2, "(idRecord, Arredo, ValorePerPezzo, QtaArredo) VALUES (@id, 'Scaffale', 430, 50)")
+        Forme.CaricaProgetto.Show()
+        Forme.CaricaProgetto.DataGridView1.CurrentCell = Forme.CaricaProgetto.DataGridView1.Item(0, 0)
+        Forme.CaricaProgetto.Button1.PerformClick()
+        Forme.ValorePerArredo.txtAreaComp.Text = "50"
+        ' 430 x 50 over 50 m2
+        Assert.AreEqual(Format(430, "#,##0.00"), Forme.ValorePerArredo.Valoreqf.Text)
+    End Sub
+
+    <Test>
     Public Sub MaterialsDensityFollowsTheirRows()
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Legno', 20)")
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Carta', 10)")
