@@ -420,14 +420,27 @@ BadCredentials:
         If ProfCorr <> "" Then Prof_NonInElenco()
         If CittaCorr <> "" Then Citta_NonInElenco()
         If AnagraficaCorr <> "" Then Anagrafica_NonInElenco()
-        AggiornaDatiNuovoProgetto()
-        If txtNomeProgetto.Text <> "" Then
-            NomeProgetto = txtNomeProgetto.Text
-            AggiornaRecord("NomeProgetto = ?", NomeProgetto)
+        ' A value declined above has been cleared from its combo: as in NuovoProgetto, an empty
+        ' combo is refused and the combos are read again after the checks.
+        If ComboProfessionista.Text = "" Then
+            MsgBox("Selezionare un professionista dall'elenco o aggiungerne uno nuovo")
+        ElseIf ComboCitta.Text = "" Then
+            MsgBox("Selezionare una città dall'elenco o aggiungerne una nuova")
+        ElseIf ComboAnagrafica.Text = "" Then
+            MsgBox("Selezionare una ragione sociale dall'elenco o aggiungerne una nuova")
+        Else
+            ProfCorr = ComboProfessionista.Text
+            CittaCorr = ComboCitta.Text
+            AnagraficaCorr = ComboAnagrafica.Text
+            AggiornaDatiNuovoProgetto()
+            If txtNomeProgetto.Text <> "" Then
+                NomeProgetto = txtNomeProgetto.Text
+                AggiornaRecord("NomeProgetto = ?", NomeProgetto)
+            End If
+            CaricaProgetto.TblRecordsTableAdapter.Fill(CaricaProgetto.DataSet51.tblRecords)
+            DensitaCarico.Visible = True
+            Me.Visible = False
         End If
-        CaricaProgetto.TblRecordsTableAdapter.Fill(CaricaProgetto.DataSet51.tblRecords)
-        DensitaCarico.Visible = True
-        Me.Visible = False
     End Sub
 
     Private Sub txtNomeProgetto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNomeProgetto.TextChanged

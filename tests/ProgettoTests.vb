@@ -140,4 +140,22 @@ Public Class ProgettoTests
         Assert.AreEqual("Nuovo nome", Forme.CaricaProgetto.DataGridView1.Item(1, 0).Value)
     End Sub
 
+    <Test>
+    Public Sub RenameWritesNoValueThatTheUserDeclined()
+        ProgettoSalvato("Progetto")
+        IdRecordCorr = Righe("SELECT idRecord FROM tblRecords").Rows(0)(0)
+        Risposta = DialogResult.No
+        With Forme.Rinomina_Progetto
+            .Show()
+            .ComboProfessionista.Text = "Dott. Rifiutato"
+            .ComboCitta.Text = "Milano"
+            .ComboAnagrafica.Text = "Beta spa"
+            .Button1.PerformClick()
+            Assert.IsTrue(.Visible)
+        End With
+        Assert.AreEqual("Selezionare un professionista dall'elenco o aggiungerne uno nuovo", Messaggi.Last())
+        Assert.AreEqual("Rossi", Righe("SELECT Professionista FROM tblRecords").Rows(0)(0))
+        Assert.AreEqual(0, Righe("SELECT * FROM tblProfessionisti").Rows.Count)
+    End Sub
+
 End Class
