@@ -16,14 +16,15 @@ Public Class ProgettoTests
         Righe("INSERT INTO tblRecords (NomeProgetto, Professionista, Citta, Anagrafica, TipoCalcolo, TipologiaAttivita, DensCarInc, Frattile, Area, FattUtilizzo, FattProt3, FattLigneo, PresenzaLegno) VALUES (?, 'Rossi', 'Roma', 'Alfa srl', 1, 'Uffici', 480, 1.2, 120, 1.2, 0.9, 0.7, 'SI')", Nome)
     End Sub
 
-    <Test>
-    Public Sub NewProjectIsStoredWithItsLookupsAndOpensItsInputForm()
+    ' A new project of the calculation that Scelta chooses on DensitaCarico, typed into NuovoProgetto
+    ' box by box, with Avanti.
+    Private Sub NuovoProgettoScritto(ByVal Scelta As RadioButton, ByVal Nome As String)
         Forme.DensitaCarico.Show()
-        Forme.DensitaCarico.RadioButton3.Checked = True
+        Scelta.Checked = True
         Forme.DensitaCarico.cmdNuovo.PerformClick()
         With Forme.NuovoProgetto
             .ActiveControl = .txtNomeProgetto
-            .txtNomeProgetto.Text = "Magazzino"
+            .txtNomeProgetto.Text = Nome
             .ActiveControl = .ComboProfessionista
             .ComboProfessionista.Text = "Rossi"
             .ActiveControl = .ComboCitta
@@ -33,6 +34,11 @@ Public Class ProgettoTests
             .ActiveControl = .Button1
             .Button1.PerformClick()
         End With
+    End Sub
+
+    <Test>
+    Public Sub NewProjectIsStoredWithItsLookupsAndOpensItsInputForm()
+        NuovoProgettoScritto(Forme.DensitaCarico.RadioButton3, "Magazzino")
         Dim Record = Righe("SELECT * FROM tblRecords WHERE NomeProgetto = 'Magazzino' ORDER BY idRecord").Rows(0)
         Assert.AreEqual({"Rossi", "Roma", "Alfa srl", "3"}, {Record!Professionista, Record!Citta, Record!Anagrafica, Record!TipoCalcolo.ToString()})
         Assert.AreEqual(1, Righe("SELECT * FROM tblProfessionisti WHERE NomeProfessionista = 'Rossi'").Rows.Count)
@@ -44,18 +50,7 @@ Public Class ProgettoTests
     <Test>
     Public Sub NewActivityProjectLeavesOneRecordThatLoadsBack()
         Righe("INSERT INTO tblAttivita (Attivita, ValoreNomCarInc, Frattile80) VALUES ('Uffici', 400, 1)")
-        Forme.DensitaCarico.Show()
-        Forme.DensitaCarico.RadioButton1.Checked = True
-        Forme.DensitaCarico.cmdNuovo.PerformClick()
-        With Forme.NuovoProgetto
-            .ActiveControl = .txtNomeProgetto
-            .txtNomeProgetto.Text = "Capannone Alfa"
-            .ActiveControl = .ComboProfessionista
-            .ComboProfessionista.Text = "Rossi"
-            .ComboCitta.Text = "Roma"
-            .ComboAnagrafica.Text = "Alfa srl"
-            .Button1.PerformClick()
-        End With
+        NuovoProgettoScritto(Forme.DensitaCarico.RadioButton1, "Capannone Alfa")
         With Forme.ValorePerAttivita
             .ComboAttivita.SelectedIndex = -1
             .ComboAttivita.SelectedIndex = 0
