@@ -78,10 +78,11 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Private Shared ReadOnly TableColumns As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
+        Private Const QuotedLiteral As String = "'(?:[^']|'')*'"
 
         ' Carries a Jet statement to SQLite. Quoted literals are left as they are.
         Friend Function SqliteText() As String
-            Dim parts = Regex.Split(CommandText, "('(?:[^']|'')*')")
+            Dim parts = Regex.Split(CommandText, "(" & QuotedLiteral & ")")
             Dim views As New List(Of String)
             For Each m As Match In Regex.Matches(CommandText, "\b(?:FROM|INTO|UPDATE)\s*\(?\s*(qry\w+)", RegexOptions.IgnoreCase)
                 views.Add(m.Groups(1).Value)
@@ -139,7 +140,7 @@ Namespace Global.System.Data.OleDb
 
         Friend Function SqliteCommand() As SqliteCommand
             Dim c As New SqliteCommand(SqliteText(), Connection.Sqlite)
-            Dim masked = Regex.Replace(c.CommandText, "'(?:[^']|'')*'", "''")
+            Dim masked = Regex.Replace(c.CommandText, QuotedLiteral, "''")
             Dim table = Regex.Match(masked, "\b(?:INTO|UPDATE|FROM)\s+""?(\w+)", RegexOptions.IgnoreCase).Groups(1).Value
             Dim columns = ParameterColumns(masked)
             For i = 0 To Parameters.Count - 1
