@@ -29,11 +29,11 @@ Public Class FattoreRischio1
 
     ''' <summary>
     ''' The record is updated before switching steps, and this form is hidden rather than closed, so
-    ''' its selection stays in place if it is shown again.
+    ''' its selection stays in place if it is shown again. If the update fails, the form stays.
     ''' </summary>
     Private Sub cmdAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvanti.Click
 
-        AggiornaDatiFattoreRischio1()
+        If Not AggiornaDatiFattoreRischio1() Then Exit Sub
 
         FattoreRischio2.Visible = True
         Me.Visible = False
@@ -87,42 +87,48 @@ Public Class FattoreRischio1
     End Sub
 
     ''' <summary>
-    ''' Each handler sets FattDim to its own button's factor and refreshes the displayed value with
-    ''' two decimals.
+    ''' Each handler sets FattDim to its own button's factor and Superficie to its class text, and
+    ''' refreshes the displayed value with two decimals.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         FattDim = 1
+        Superficie = Trim(RadioButton1.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         FattDim = 1.2
+        Superficie = Trim(RadioButton2.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         FattDim = 1.4
+        Superficie = Trim(RadioButton3.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
     Private Sub RadioButton4_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         FattDim = 1.6
+        Superficie = Trim(RadioButton4.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         FattDim = 1.8
+        Superficie = Trim(RadioButton5.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         FattDim = 2
+        Superficie = Trim(RadioButton6.Text)
         txtdq1.Text = Format(FattDim, "#,##0.00")
     End Sub
 
 
     '################### AGGIORNA DATI #############################
-    Public Sub AggiornaDatiFattoreRischio1()
+    Public Function AggiornaDatiFattoreRischio1() As Boolean
 
         Connessione()
 
@@ -149,17 +155,16 @@ Public Class FattoreRischio1
 
         Try
             ' ExecuteNonQuery returns the affected row count; converting it to Boolean gives True
-            ' for any nonzero count.
+            ' for any nonzero count. The connection is closed whatever the count.
             isOK = comm.ExecuteNonQuery
-
-            If isOK Then
-                connLocale.Close()
-            End If
+            connLocale.Close()
+            AggiornaDatiFattoreRischio1 = True
 
         Catch ex As Exception
+            MsgBox("Errore: I dati non sono corretti")
             connLocale.Close()
         End Try
-    End Sub
+    End Function
 
 
 

@@ -117,9 +117,9 @@ ErroreInserimentoNumeric:
 
     Private Sub cmdAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvanti.Click
         ' Saving area and density comes first, then the current detail id is looked up, then
-        ' FattoreRischio1 is shown. If the area box is empty the save method only shows a message
-        ' and returns, and the later steps still run.
-        AggiornaDatiArredoMaterInDep()
+        ' FattoreRischio1 is shown. If the area box is empty, or the save fails, the save method
+        ' shows a message and the form stays.
+        If Not AggiornaDatiArredoMaterInDep() Then Exit Sub
 
         IdentificaIdDettaglioCorrente()
         FattoreRischio1.Visible = True
@@ -154,7 +154,7 @@ ErroreInserimentoNumeric:
             MessageBox.Show("Il db non è ancora connesso", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
     End Sub
-    Public Sub AggiornaDatiArredoMaterInDep()
+    Public Function AggiornaDatiArredoMaterInDep() As Boolean
         Dim status As Boolean
         Call Connessione()
 
@@ -162,7 +162,8 @@ ErroreInserimentoNumeric:
         objConn.Open()
         If txtAreaComp.Text = "" Then
             MsgBox("Inserire il valore dell'Area")
-            Exit Sub
+            objConn.Close()
+            Exit Function
         End If
         ' Format returns a two-decimal string with a thousands separator that depends on the
         ' current culture, for example 1234.567 becomes 1,234.57 under an English culture. This
@@ -184,15 +185,14 @@ ErroreInserimentoNumeric:
 
         Try
             status = (obj.ExecuteNonQuery <> 0)
-            If status = True Then
-                objConn.Close()
-            End If
+            objConn.Close()
+            AggiornaDatiArredoMaterInDep = True
 
         Catch ex As Exception
             MsgBox("Errore: I dati non sono corretti")
             objConn.Close()
         End Try
-    End Sub
+    End Function
 
     Private Sub cmdAggAttivitaAlDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAggAttivitaAlDB.Click
         InserisciNuovoArredo()
@@ -238,6 +238,7 @@ ErroreInserimentoNumeric:
         Else
             MsgBox("Prego inserire il nuovo arredo e il valore del carico di incendio specifico .")
         End If
+        objConn.Close()
         ' Runs on every path, including a rejected input. After a successful insert the status
         ' field is True, so the refresh shows the new entry in the combo box.
         AggiornaCombobox()
@@ -295,11 +296,10 @@ ErroreInserimentoNumeric:
                     MsgBox("Item cancellato con successo")
                     txtValoreMJPezzo.Text = ""
                     AggiornaCombobox()
-
-                    objConn.Close()
                 End If
             End If
         End If
+        objConn.Close()
     End Sub
 
 
@@ -341,6 +341,7 @@ ErroreInserimentoNumeric:
         Else
             MsgBox("Prego inserire la nuova merce in deposito e il valore del carico di incendio specifico .")
         End If
+        objConn.Close()
         ' As with furniture, the refresh runs even when the input was rejected, and after a
         ' successful insert the new goods name and value are shown.
         AggiornaComboMatDep()
@@ -385,10 +386,10 @@ ErroreInserimentoNumeric:
                     MsgBox("Item cancellato con successo")
                     txtValoreMJm3.Text = ""
                     AggiornaComboMatDep()
-                    objConn.Close()
                 End If
             End If
         End If
+        objConn.Close()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -419,6 +420,7 @@ ErroreInserimentoNumeric:
         ' method returns and nothing is inserted.
         If ComboArredo.Text = "" Then
             MsgBox("Selezionare un tipo di arredo")
+            objConn.Close()
             Exit Sub
         End If
         Arredo = ComboArredo.Text
@@ -426,6 +428,7 @@ ErroreInserimentoNumeric:
 
         If txtQta.Text = "" Then
             MsgBox("Inserire la quantità degli arredi")
+            objConn.Close()
             Exit Sub
         End If
         QtaArredo = txtQta.Text
@@ -467,6 +470,7 @@ ErroreInserimentoNumeric:
         objConn.Open()
         If ComboArredo.Text = "" Then
             MsgBox("Selezionare un tipo di arredo")
+            objConn.Close()
             Exit Sub
         End If
         Arredo = ComboArredo.Text
@@ -474,6 +478,7 @@ ErroreInserimentoNumeric:
 
         If txtQta.Text = "" Then
             MsgBox("Inserire la quantità degli arredi")
+            objConn.Close()
             Exit Sub
         End If
         QtaArredo = txtQta.Text
@@ -523,6 +528,7 @@ ErroreInserimentoNumeric:
         objConn.Open()
         If ComboMatDep.Text = "" Then
             MsgBox("Selezionare un tipo di merce in deposito")
+            objConn.Close()
             Exit Sub
         End If
         MaterialeInDeposito = ComboMatDep.Text
@@ -530,6 +536,7 @@ ErroreInserimentoNumeric:
 
         If txtQtaMerce.Text = "" Then
             MsgBox("Inserire la quantità degli arredi")
+            objConn.Close()
             Exit Sub
         End If
         QtaMerce = txtQtaMerce.Text

@@ -186,6 +186,8 @@ L1:
                 ' IdRecordCorrente runs before the insert, whose SQL embeds IdRecordCorr.
                 IdRecordCorrente()
                 Call InserisciDatiAttivita()
+                ' A failed insert leaves the flag unset, and the form stays.
+                If OperazioneDatiAttivita <> "InserimentoAttività" Then Exit Sub
             End If
             FattoreRischio1.Visible = True
             Me.Visible = False
@@ -287,6 +289,7 @@ L1:
             Loop
             MyReader.Close()
             MyReader = Nothing
+            Conn.Close()
         End If
 
 
@@ -334,6 +337,7 @@ L1:
             End Try
 
         End If
+        Conn.Close()
         Call AggiornaCombobox()
     End Sub
 
@@ -380,8 +384,9 @@ L1:
 
         ' Id is shared, so this also changes the row that Assegna_Valori reads.
         Id = Me.ComboAttivita.SelectedValue
-        If IsDBNull(Id) Then
+        If Id Is Nothing OrElse IsDBNull(Id) Then
             MsgBox("Seleziona l'attività da eliminare dalla lista")
+            Conn.Close()
             Exit Sub
         End If
 
@@ -403,11 +408,9 @@ L1:
                 MsgBox("Item cancellato con successo")
                 Me.txtValoreMJm2.Text = ""
                 AggiornaCombobox()
-
-
-                Conn.Close()
             End If
         End If
+        Conn.Close()
     End Sub
 
     Public Sub InserisciDatiAttivita()
@@ -665,7 +668,7 @@ L1:
         Dim VariabileProcesso As New Process
 
         With VariabileProcesso.StartInfo
-            .Arguments = "eg:- C:\AlleTec\Circolare.pdf"
+            .Arguments = "C:\AlleTec\Circolare.pdf"
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Maximized
             .WorkingDirectory = "C:\Programmi\Adobe\Reader 9.0\Reader\"
@@ -697,7 +700,7 @@ Gestione_Errore:
         Dim VariabileProcesso As New Process
 
         With VariabileProcesso.StartInfo
-            .Arguments = My.Application.Info.DirectoryPath & "\Circolare.pdf"
+            .Arguments = """" & My.Application.Info.DirectoryPath & "\Circolare.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Minimized
             .WorkingDirectory = "C:\Program Files (x86)\Adobe\Reader 9.0\Reader\"
@@ -714,14 +717,14 @@ Gestione_Errore:
 
     ''' <summary>
     ''' Accepts values from 1 to 2 inclusive; anything else brings a warning and restores the
-    ''' fractile of the selected catalogue row. Val stops at a comma, so '1,5' is checked as 1 and
+    ''' fractile of the selected catalogue row (an empty box while no row is selected). Val stops at a comma, so '1,5' is checked as 1 and
     ''' passes. e.Cancel stays False, so focus still moves on.
     ''' </summary>
     Private Sub txtFrattile_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtFrattile.Validating
 
         If Val(Me.txtFrattile.Text) < 1 Or Val(Me.txtFrattile.Text) > 2 Then
             MsgBox("Il valore del frattile 80% immesso non è compreso fra quelli suggeriti nella circolare n° 414 del 28 marzo 2008. Si consiglia di consultare il documento nell'help di riferimento", MsgBoxStyle.Information)
-            Me.txtFrattile.Text = CStr(ComboAttivita.SelectedItem("Frattile80"))
+            Me.txtFrattile.Text = If(ComboAttivita.SelectedItem Is Nothing, "", CStr(ComboAttivita.SelectedItem("Frattile80")))
         End If
 
     End Sub

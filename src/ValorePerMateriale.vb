@@ -75,12 +75,12 @@ Public Class ValorePerMateriale
 
     ''' <summary>
     ''' The area and density are written first, then IdDettaglioCorr is set, so both are in place
-    ''' before FattoreRischio1 is shown.
+    ''' before FattoreRischio1 is shown. If they are not written, the form stays.
     ''' </summary>
     Private Sub cmdAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvanti.Click
 
         'qui si aggiornano i dati dell'area del compartimento
-        AggiornaDatiMateriale()
+        If Not AggiornaDatiMateriale() Then Exit Sub
         'anche il valore di densita di carico di incendio specifico
         IdentificaIdDettaglioCorrente()
         FattoreRischio1.Visible = True
@@ -89,7 +89,7 @@ Public Class ValorePerMateriale
     End Sub
 
     ' Aggiorna i valori nella tabella tblRecord dell'area e della densita di carico
-    Sub AggiornaDatiMateriale()
+    Function AggiornaDatiMateriale() As Boolean
 
         Connessione() 'Prima connessione al db
 
@@ -99,7 +99,8 @@ Public Class ValorePerMateriale
         'Controllo che esista area 
         If txtAreaComp.Text = "" Then
             MsgBox("Inserire il valore dell'Area")
-            Exit Sub
+            ObjConn.Close()
+            Exit Function
         Else
             Area = txtAreaComp.Text
         End If
@@ -122,17 +123,16 @@ Public Class ValorePerMateriale
             ' ExecuteNonQuery returns the affected row count; converted to Boolean, any nonzero
             ' count is True and zero is False.
             exito = cmd.ExecuteNonQuery()
-            If exito = True Then
-                'rimuove tutte le risorse allocate associate alla connessione e chiude tutti i reader aperti
-                ObjConn.Close()
-            End If
+            'rimuove tutte le risorse allocate associate alla connessione e chiude tutti i reader aperti
+            ObjConn.Close()
+            AggiornaDatiMateriale = True
         Catch ex As Exception
             MsgBox("Errore: I dati non sono corretti")
             ObjConn.Close()
-            Exit Sub
+            Exit Function
         End Try
 
-    End Sub
+    End Function
 
     Sub IdentificaIdDettaglioCorrente()
 
@@ -238,6 +238,7 @@ Public Class ValorePerMateriale
             MsgBox("Prego inserire il nuovo materiale e il valore del carico di incendio specifico .") ' Se non inserisce il materiale o il valore nell'Input Box
 
         End If
+        ObjConn.Close()
 
         ' Runs whatever the insert's outcome, so the catalogue is reloaded even after an error or
         ' an empty input.
@@ -284,8 +285,9 @@ Public Class ValorePerMateriale
         'Nel caso in cui la combobox non sia piena o non sia stata fatta nessuna selezione
         Id = ComboMat.SelectedValue ' la variabile Id contiene l'identificativo del materiale selezionato
 
-        If IsDBNull(Id) Then ' funzione che verifica se il valore è DBNull
+        If Id Is Nothing OrElse IsDBNull(Id) Then ' funzione che verifica se il valore è DBNull
             MsgBox("Seleziona l'attività da eliminare dalla lista")
+            ObjConn.Close()
             Exit Sub
         Else
             'Chiede conferma all'utente di eliminare un item
@@ -311,10 +313,10 @@ Public Class ValorePerMateriale
                 If exito = True Then
                     txtValorePerKg.Text = "" 'Svuota la casella di testo del valore per kg
                     AggiornaCombobox()
-                    ObjConn.Close() 'Chiude la connessione al db 
                 End If
             End If
         End If
+        ObjConn.Close() 'Chiude la connessione al db 
 
     End Sub
 
@@ -343,6 +345,7 @@ Public Class ValorePerMateriale
         'Controllo che esista Materiale 
         If ComboMat.Text = "" Then
             MsgBox("Selezionare un tipo di materiale")
+            ObjConn.Close()
             Exit Sub
         Else
             ' Fields are checked in screen order (material, quantity, Psi, m), and the first empty
@@ -357,6 +360,7 @@ Public Class ValorePerMateriale
         'Controllo che esista Qta 
         If txtQta.Text = "" Then
             MsgBox("Inserire la quantità dei materiali")
+            ObjConn.Close()
             Exit Sub
         Else
             QtaMat = txtQta.Text
@@ -365,6 +369,7 @@ Public Class ValorePerMateriale
         'Controllo che esista fattorePsi 
         If FattorePsi.Text = "" Then
             MsgBox("Inserire il Fattore Psi")
+            ObjConn.Close()
             Exit Sub
         Else
             txtFattorePsi = FattorePsi.Text
@@ -373,6 +378,7 @@ Public Class ValorePerMateriale
         'Controllo che esista fattoreM
         If FattoreM.Text = "" Then
             MsgBox("Inserire il fattore M")
+            ObjConn.Close()
             Exit Sub
         Else
             txtFattoreM = FattoreM.Text

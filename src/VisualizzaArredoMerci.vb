@@ -26,6 +26,10 @@ Public Class VisualizzaArredoMerci
         Dim colNum As Integer
         Dim rowNum As Integer
 
+        If Me.DataGridView1.CurrentCell Is Nothing Then
+            MsgBox("Seleziona il record da cancellare")
+            Exit Sub
+        End If
         colNum = Me.DataGridView1.CurrentCell.ColumnIndex
         rowNum = Me.DataGridView1.CurrentCell.RowIndex
 
@@ -40,38 +44,42 @@ Public Class VisualizzaArredoMerci
         Dim connection As New System.Data.OleDb.OleDbConnection(ConnString) 'Creo la connessione al db
         connection.Open() 'apro la connessione al db
 
-        If IsDBNull(SelIdDettagli) = True Then
-            MsgBox("Seleziona il record da cancellare")
-        Else
+        Try
+            If IsDBNull(SelIdDettagli) = True Then
+                MsgBox("Seleziona il record da cancellare")
+            Else
 
-        Dim strSqlDeleteDettagli As String = "Delete * FROM(tblDettaglio)WHERE(idDettaglio)=?"
+            Dim strSqlDeleteDettagli As String = "Delete * FROM(tblDettaglio)WHERE(idDettaglio)=?"
 
-            Dim MsgTxt = "Confermi l'eliminazione del record ?"
-            ' DefaultButton2 makes No the default, so pressing Enter does not delete.
-            Dim style = MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2
-            Dim title = "Cancellazione Item"
-            Dim response As MsgBoxResult = MsgBox(MsgTxt, style, title)
-            Dim cmd As New System.Data.OleDb.OleDbCommand(strSqlDeleteDettagli, connection)
-            cmd.Parameters.AddWithValue("?", SelIdDettagli)
-            Dim valore As Boolean
-            If response = MsgBoxResult.Yes Then
-                ' ExecuteNonQuery returns the count of deleted rows, which converts to Boolean: 1
-                ' gives True, while 0 gives False and skips the message, refill and recalculation.
-                valore = cmd.ExecuteNonQuery 'cancella il record
+                Dim MsgTxt = "Confermi l'eliminazione del record ?"
+                ' DefaultButton2 makes No the default, so pressing Enter does not delete.
+                Dim style = MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2
+                Dim title = "Cancellazione Item"
+                Dim response As MsgBoxResult = MsgBox(MsgTxt, style, title)
+                Dim cmd As New System.Data.OleDb.OleDbCommand(strSqlDeleteDettagli, connection)
+                cmd.Parameters.AddWithValue("?", SelIdDettagli)
+                Dim valore As Boolean
+                If response = MsgBoxResult.Yes Then
+                    ' ExecuteNonQuery returns the count of deleted rows, which converts to Boolean: 1
+                    ' gives True, while 0 gives False and skips the message, refill and recalculation.
+                    valore = cmd.ExecuteNonQuery 'cancella il record
 
-                If valore = True Then
-                    MsgBox("Item cancellato con successo")
+                    If valore = True Then
+                        MsgBox("Item cancellato con successo")
 
-                    ' The filter set at load stays on the binding source, so the refilled grid
-                    ' still shows only the current record's rows.
-                    Me.QryRecordsDettaglioTableAdapter.Fill(Me.AlleTecDataSet1.qryRecordsDettaglio)
+                        ' The filter set at load stays on the binding source, so the refilled grid
+                        ' still shows only the current record's rows.
+                        Me.QryRecordsDettaglioTableAdapter.Fill(Me.AlleTecDataSet1.qryRecordsDettaglio)
 
-                    connection.Close()
-                    CalcoloDensCarInc()
-                    CalcoloDensCarIncArea()
+                        connection.Close()
+                        CalcoloDensCarInc()
+                        CalcoloDensCarIncArea()
+                    End If
                 End If
             End If
-        End If
+        Finally
+            connection.Close()
+        End Try
 
     End Sub
 

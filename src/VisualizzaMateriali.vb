@@ -28,6 +28,10 @@ Public Class VisualizzaMateriali
         Dim StringaCancellazione As String
         Dim MyConnection As OleDb.OleDbConnection
 
+        If DataGridView1.CurrentCell Is Nothing Then
+            MsgBox("Seleziona il record da cancellare")
+            Exit Sub
+        End If
         ColumnIndex = DataGridView1.CurrentCell.ColumnIndex
         RowIndex = DataGridView1.CurrentCell.RowIndex
         ' Column index 0 is the first column added to the grid, which is bound to
@@ -38,43 +42,47 @@ Public Class VisualizzaMateriali
         MyConnection = New System.Data.OleDb.OleDbConnection(ConnString)
         MyConnection.Open()
 
-        If IsDBNull(idDaCancellare) Then
-            MsgBox("Seleziona il record da cancellare")
+        Try
+            If IsDBNull(idDaCancellare) Then
+                MsgBox("Seleziona il record da cancellare")
 
-        Else
-            StringaCancellazione = "Delete * FROM" & "(" & "tblDettaglio" & ")" &
-                                   "WHERE" & "(" & "idDettaglio" & ")" & "=" &
-                                   "?"
+            Else
+                StringaCancellazione = "Delete * FROM" & "(" & "tblDettaglio" & ")" &
+                                       "WHERE" & "(" & "idDettaglio" & ")" & "=" &
+                                       "?"
 
-            Dim Messaggio As String
-            Dim MyStile As MsgBoxStyle
-            Dim MyTitolo As String
-            Dim MieRisposte As MsgBoxResult
-            Messaggio = "Confermi l'eliminazione del record ?"
-            ' vbDefaultButton2 makes No the default button, so pressing Enter does not delete.
-            MyStile = vbCritical + vbYesNo + vbDefaultButton2
-            MyTitolo = "Cancellazione Item"
-            MieRisposte = MsgBox(Messaggio, MyStile, MyTitolo)
-            If MieRisposte = vbYes Then
-                Dim MyCommand As New OleDb.OleDbCommand(StringaCancellazione, MyConnection)
-                ' OleDb parameters are matched by position, so this value fills the single ? in
-                ' the statement.
-                MyCommand.Parameters.AddWithValue("?", idDaCancellare)
-                ' The affected-row count converts to Boolean: 1 deleted row gives True, while 0
-                ' gives False and nothing further happens.
-                Dim esito As Boolean = MyCommand.ExecuteNonQuery
+                Dim Messaggio As String
+                Dim MyStile As MsgBoxStyle
+                Dim MyTitolo As String
+                Dim MieRisposte As MsgBoxResult
+                Messaggio = "Confermi l'eliminazione del record ?"
+                ' vbDefaultButton2 makes No the default button, so pressing Enter does not delete.
+                MyStile = vbCritical + vbYesNo + vbDefaultButton2
+                MyTitolo = "Cancellazione Item"
+                MieRisposte = MsgBox(Messaggio, MyStile, MyTitolo)
+                If MieRisposte = vbYes Then
+                    Dim MyCommand As New OleDb.OleDbCommand(StringaCancellazione, MyConnection)
+                    ' OleDb parameters are matched by position, so this value fills the single ? in
+                    ' the statement.
+                    MyCommand.Parameters.AddWithValue("?", idDaCancellare)
+                    ' The affected-row count converts to Boolean: 1 deleted row gives True, while 0
+                    ' gives False and nothing further happens.
+                    Dim esito As Boolean = MyCommand.ExecuteNonQuery
 
-                If esito = True Then
-                    MsgBox("Item cancellato con successo")
-                    ' ClearBeforeFill empties the table before the refill, and the binding source
-                    ' keeps its filter, so the grid again shows only the current record's rows.
-                    QryRecordsDettaglio2TableAdapter.Fill(Me.AlleTecDataSet2.qryRecordsDettaglio2)
-                    MyConnection.Close()
-                    CalcoloDensCarInc()
-                    CalcoloDensCarIncArea()
+                    If esito = True Then
+                        MsgBox("Item cancellato con successo")
+                        ' ClearBeforeFill empties the table before the refill, and the binding source
+                        ' keeps its filter, so the grid again shows only the current record's rows.
+                        QryRecordsDettaglio2TableAdapter.Fill(Me.AlleTecDataSet2.qryRecordsDettaglio2)
+                        MyConnection.Close()
+                        CalcoloDensCarInc()
+                        CalcoloDensCarIncArea()
+                    End If
                 End If
             End If
-        End If
+        Finally
+            MyConnection.Close()
+        End Try
     End Sub
 
     Private Sub QryRecordsDettaglio2BindingSource_CurrentChanged(sender As System.Object, e As System.EventArgs)

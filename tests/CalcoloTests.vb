@@ -58,6 +58,15 @@ Public Class CalcoloTests
         Forme.ValorePerAttivita.Command3.PerformClick()
         Assert.AreEqual(0, Righe("SELECT * FROM tblAttivita").Rows.Count)
         Assert.AreEqual(0, Forme.ValorePerAttivita.ComboAttivita.Items.Count)
+        Forme.ValorePerAttivita.Command3.PerformClick()
+        Assert.AreEqual("Seleziona l'attività da eliminare dalla lista", Messaggi.Last())
+        ' Leaving the empty fractile box while no activity is chosen only warns.
+        With Forme.ValorePerAttivita
+            .ActiveControl = .txtFrattile
+            .txtFrattile.Text = ""
+            .ActiveControl = .txtAreaComp
+        End With
+        Assert.That(Messaggi.Last(), Does.StartWith("Il valore del frattile 80% immesso"))
     End Sub
 
     <Test>
@@ -72,6 +81,10 @@ Public Class CalcoloTests
         Righe("INSERT INTO tblArredo (Arredo, ValorePerPezzo) VALUES ('Scrivania', 10)")
         Righe("INSERT INTO tblMaterialeInDeposito (MaterialeInDeposito, ValorePerM3) VALUES ('Carta', 100)")
         ProgettoCorrente(2)
+        Forme.VisualizzaArredoMerci.Show()
+        Forme.VisualizzaArredoMerci.Button3.PerformClick()
+        Assert.AreEqual({"Seleziona il record da cancellare"}, Messaggi.ToArray())
+        Forme.VisualizzaArredoMerci.Close()
         With Forme.ValorePerArredo
             .Show()
             .txtAreaComp.Text = "10"
@@ -114,6 +127,10 @@ Public Class CalcoloTests
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Legno', 20)")
         Righe("INSERT INTO tblMateriale (Materiale, CaricoIncSpecif) VALUES ('Carta', 10)")
         ProgettoCorrente(3)
+        Forme.VisualizzaMateriali.Show()
+        Forme.VisualizzaMateriali.Button3.PerformClick()
+        Assert.AreEqual({"Seleziona il record da cancellare"}, Messaggi.ToArray())
+        Forme.VisualizzaMateriali.Close()
         With Forme.ValorePerMateriale
             .Show()
             .txtAreaComp.Text = "25"
@@ -175,7 +192,10 @@ Public Class CalcoloTests
             .ComboMat.SelectedIndex = -1
             .ComboMat.SelectedIndex = 0
             .Button2.PerformClick()
+            .cmdAvanti.PerformClick()
         End With
+        Forme.ValorePerArredo.Show()
+        Forme.ValorePerArredo.cmdAvanti.PerformClick()
         Forme.ValorePerAttivita.Show()
         Forme.ValorePerAttivita.cmdAvanti.PerformClick()
         FattUtilizzo = 0
@@ -183,7 +203,7 @@ Public Class CalcoloTests
         Forme.FattoreRischio2.cmdAvanti.PerformClick()
         Forme.ElementiStrutturaliLigneiEsposti.Show()
         Forme.ElementiStrutturaliLigneiEsposti.cmdAvanti.PerformClick()
-        Assert.AreEqual({"Inserire la quantità dei materiali", "Selezionare una tipologia in elenco", "Scegliere la classe di rischio", "Scegliere il tipo di legno e inserire la superficie esposta"}, Messaggi.ToArray())
+        Assert.AreEqual({"Inserire la quantità dei materiali", "Inserire il valore dell'Area", "Inserire il valore dell'Area", "Selezionare una tipologia in elenco", "Scegliere la classe di rischio", "Scegliere il tipo di legno e inserire la superficie esposta"}, Messaggi.ToArray())
         Assert.AreEqual(0, Righe("SELECT * FROM tblDettaglio").Rows.Count)
         Assert.IsFalse(Forme.FattoreRischio1.Visible Or Forme.FattoreProtezione.Visible Or Forme.TotaleFormula.Visible)
     End Sub
@@ -199,6 +219,12 @@ Public Class CalcoloTests
             End Using
         Next
         Assert.AreEqual({1, 1.2, 1.4, 2}.Select(Function(Fattore) Format(Fattore, "#,##0.00")).ToArray(), Fattori.ToArray())
+        ' Another class chosen by hand is stored with its own factor.
+        ProgettoCorrente(1)
+        Forme.FattoreRischio1.Show()
+        Forme.FattoreRischio1.RadioButton3.Checked = True
+        Forme.FattoreRischio1.cmdAvanti.PerformClick()
+        Assert.AreEqual({1.4, "1.000  ≤  A  <  2.500"}, {Record!FattDim, Record!Superficie})
     End Sub
 
     <Test>
