@@ -37,6 +37,8 @@ Public Class CaricaProgetto
 
         Dim Risposta As MsgBoxResult
 
+        ' An empty list has no current cell, and there is nothing to load.
+        If Me.DataGridView1.CurrentCell Is Nothing Then Exit Sub
         x = Me.DataGridView1.CurrentCell.ColumnIndex
         y = Me.DataGridView1.CurrentCell.RowIndex
         ' Cells are read by position: 0 is idRecord, 1 NomeProgetto and 4 TipoCalcolo, matching
@@ -49,7 +51,7 @@ Public Class CaricaProgetto
         'recupera il record selezionato dalla classifica
         Stringa1 = "Hai scelto di caricare il Progetto " + NomeProgetto + " ?"
         ' DefaultButton2 makes No the default, so pressing Enter does not load the project.
-        Risposta = MsgBox(Stringa1, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Carica progetto")
+        Risposta = MsgBox(Stringa1, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Carica progetto")
         If Risposta = MsgBoxResult.Yes Then
 
             Me.Visible = False
@@ -93,6 +95,10 @@ Public Class CaricaProgetto
         Dim RispostaCancella As MsgBoxResult
         Dim StringaCancella As String
 
+        If Me.DataGridView1.CurrentCell Is Nothing Then
+            MsgBox("Seleziona il record da cancellare")
+            Exit Sub
+        End If
         x = Me.DataGridView1.CurrentCell.ColumnIndex
         y = Me.DataGridView1.CurrentCell.RowIndex
 
@@ -106,6 +112,7 @@ Public Class CaricaProgetto
 
         If IsDBNull(idRec) Then
             MsgBox("Seleziona il record da cancellare")
+            Cnn2.Close()
             Exit Sub
         End If
 
@@ -129,7 +136,6 @@ Public Class CaricaProgetto
             If intRecordsAffected = True Then
 
                 TblRecordsTableAdapter.Fill(DataSet51.tblRecords)
-                Cnn2.Close()
 
             End If
 
@@ -137,6 +143,7 @@ Public Class CaricaProgetto
             TblRecordsTableAdapter.Fill(DataSet51.tblRecords)
 
         End If
+        Cnn2.Close()
 
     End Sub
 

@@ -93,8 +93,8 @@ Module Funzioni
     Public Sub CaricaForms()
 
         ' Any runtime error, such as a failed Open, a missing column or a DBNull that cannot go
-        ' into a Text property, jumps to Err_TipoCalcolo; whatever controls were filled before the
-        ' failing line stay filled.
+        ' into a Text property, jumps to Err_TipoCalcolo, which says so; whatever controls were
+        ' filled before the failing line stay filled.
         On Error GoTo Err_TipoCalcolo
 
         Dim CmdString As String
@@ -430,13 +430,16 @@ Module Funzioni
 
 Exit_TipoCalcolo:
         ' Reached on success, on the not-open branch and after any error, so ProgettoCaricato ends
-        ' False on every path out of this sub.
+        ' False and the connection, with its reader, is closed on every path out of this sub.
         ProgettoCaricato = False
+        If conn IsNot Nothing Then conn.Close()
         Exit Sub
 
 Err_TipoCalcolo:
-        ' Resume clears the pending error and continues at the exit label, which is why the error
-        ' branch also ends with ProgettoCaricato set to False.
+        ' The user is told that the project was not loaded in full. Resume clears the pending error
+        ' and continues at the exit label, which is why the error branch also ends with
+        ' ProgettoCaricato set to False.
+        MsgBox("Errore: il progetto non è stato caricato - " & Err.Description)
         Resume Exit_TipoCalcolo
 
     End Sub

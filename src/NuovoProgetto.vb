@@ -80,6 +80,7 @@ L1:
         Else
             ComboProfessionista.Text = ""
             ComboProfessionista.Select()
+            Conn.Close()
         End If
     End Sub
     ''' <summary>
@@ -179,6 +180,7 @@ L1:
         Else
             ComboCitta.Text = ""
             ComboCitta.Select()
+            Conn.Close()
         End If
     End Sub
     ''' <summary>
@@ -260,6 +262,7 @@ L1:
         Else
             ComboAnagrafica.Text = ""
             ComboAnagrafica.Select()
+            Conn.Close()
         End If
     End Sub
     ''' <summary>
@@ -313,7 +316,7 @@ L1:
             ' IdRecordCorrente runs before the update, whose WHERE clause selects the row by
             ' IdRecordCorr.
             IdRecordCorrente()
-            AggiornaDatiNuovoProgetto()
+            If Not AggiornaDatiNuovoProgetto() Then Exit Sub
             ' TipoCalcolo picks the follow-up form: 1 shows ValorePerAttivita, 2 shows
             ' ValorePerArredo and 3 shows ValorePerMateriale. Any other value shows no form, but
             ' this form still closes below.
@@ -343,7 +346,7 @@ L1:
     ''' Writes the chosen professional, city, company name and TipoCalcolo into the tblRecords row
     ''' keyed by IdRecordCorr.
     ''' </summary>
-    Public Sub AggiornaDatiNuovoProgetto()
+    Public Function AggiornaDatiNuovoProgetto() As Boolean
         Connessione()
         Dim Conn As New OleDbConnection(ConnString)
         Conn.Open()
@@ -360,18 +363,17 @@ L1:
         objCommand.Parameters.AddWithValue("@e", AnagraficaCorr)
         objCommand.Parameters.AddWithValue("@f", TipoCalcolo)
         objCommand.Parameters.AddWithValue("@g", IdRecordCorr)
-        ' Any database error is caught and reported with a generic message, and the caller still
-        ' goes on to open the next form.
+        ' Any database error is caught and reported with a generic message, and the caller then
+        ' stays on this form.
         Try
             UpdateProg = objCommand.ExecuteNonQuery()
-            If UpdateProg Then
-                Conn.Close()
-            End If
+            Conn.Close()
+            AggiornaDatiNuovoProgetto = True
         Catch ex As Exception
             MsgBox("Errore: I dati non sono corretti")
             Conn.Close()
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' Closes this form, calls Fine, closes the shared Conn connection and then ends the whole
     ''' application with End, so nothing after it runs.

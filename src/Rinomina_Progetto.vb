@@ -107,6 +107,7 @@ BadCredentials:
             ' picked or typed.
             ComboProfessionista.Text = ""
             ComboProfessionista.Select()
+            conn.Close()
 
         End If
 
@@ -191,6 +192,7 @@ BadCredentials:
         Else
             ComboCitta.Text = ""
             ComboCitta.Select()
+            conn.Close()
 
         End If
 
@@ -274,6 +276,7 @@ BadCredentials:
         Else
             ComboAnagrafica.Text = ""
             ComboAnagrafica.Select()
+            conn.Close()
 
         End If
 
@@ -297,7 +300,7 @@ BadCredentials:
     ''' Writes the professional, city, company and TipoCalcolo into the tblRecords row whose
     ''' idRecord equals IdRecordCorr. If no row has that id, nothing changes and no message appears.
     ''' </summary>
-    Public Sub AggiornaDatiNuovoProgetto()
+    Public Function AggiornaDatiNuovoProgetto() As Boolean
         Call Connessione()
         Dim cmd As OleDbCommand
         Dim conn As New OleDbConnection(ConnString)
@@ -317,16 +320,16 @@ BadCredentials:
 
         Try
             Dim rowsaffected As Boolean = (cmd.ExecuteNonQuery() <> 0)
-            If rowsaffected = True Then
-                conn.Close()
-            End If
+            conn.Close()
+            AggiornaDatiNuovoProgetto = True
 
         Catch ex As Exception
-            ' Every exception from the update, whatever its cause, produces this one message.
+            ' Every exception from the update, whatever its cause, produces this one message, and
+            ' the caller stays on this form.
             MsgBox("Errore: I dati non sono corretti")
             conn.Close()
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' The End statement stops the whole application at once, so closing this form here also ends
@@ -432,7 +435,7 @@ BadCredentials:
             ProfCorr = ComboProfessionista.Text
             CittaCorr = ComboCitta.Text
             AnagraficaCorr = ComboAnagrafica.Text
-            AggiornaDatiNuovoProgetto()
+            If Not AggiornaDatiNuovoProgetto() Then Exit Sub
             If txtNomeProgetto.Text <> "" Then
                 NomeProgetto = txtNomeProgetto.Text
                 AggiornaRecord("NomeProgetto = ?", NomeProgetto)

@@ -112,6 +112,12 @@ Public Class ProgettoTests
         Forme.CaricaProgetto.Button2.PerformClick()
         Assert.AreEqual({"Primo"}, Righe("SELECT NomeProgetto FROM tblRecords").Rows.Cast(Of DataRow).Select(Function(Riga) Riga(0)).ToArray())
         Assert.AreEqual(1, Forme.CaricaProgetto.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(Riga) Not Riga.IsNewRow))
+        ' An empty list has nothing to delete or load.
+        Forme.CaricaProgetto.Button2.PerformClick()
+        Forme.CaricaProgetto.Button2.PerformClick()
+        Forme.CaricaProgetto.Button1.PerformClick()
+        Assert.AreEqual("Seleziona il record da cancellare", Messaggi.Last())
+        Assert.IsTrue(Forme.CaricaProgetto.Visible)
     End Sub
 
     <Test>
