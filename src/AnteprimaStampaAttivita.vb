@@ -81,11 +81,12 @@ Partial Public Class AnteprimaStampaAttivita
         ' Questo codice utilizza l'oggetto Grafico per creare una linea
         ' orizzontale
         Dim g As Graphics
-        g = Me.CreateGraphics()
+        g = e.Graphics
         ' creo una penna di colore Maroon
         Dim p2 As New Pen(Color.Maroon)
         ' disegna una linea usando la penna
         g.DrawLine(p2, 20, 75, 670, 75)
+        p2.Dispose()
 
     End Sub
 

@@ -125,27 +125,27 @@ Public Class Form1
             If i < bds.Count Then
                 appo = dts.Tables("Products").Rows(i).Item(0)
                 'PadLeft assegna spazi a sx applicando lunghezza massima
-                e.Graphics.DrawString(appo.PadLeft(5 - Len(appo)), F_12, Brushes.Black, Col1, Pt_Y)
+                e.Graphics.DrawString(appo.PadLeft(5), F_12, Brushes.Black, Col1, Pt_Y)
                 appo = dts.Tables("Products").Rows(i).Item(1)
                 e.Graphics.DrawString(appo, F_12, Brushes.Black, Col2, Pt_Y)
                 appo = dts.Tables("Products").Rows(i).Item(2)
-                e.Graphics.DrawString(appo.PadLeft(10 - Len(appo)), F_12, Brushes.Black, Col3, Pt_Y)
+                e.Graphics.DrawString(appo.PadLeft(10), F_12, Brushes.Black, Col3, Pt_Y)
                 appo = dts.Tables("Products").Rows(i).Item(3)
                 ' The price in column 3 is converted implicitly to Double and added to the page
                 ' value.
                 valorepagina = valorepagina + appo
-                e.Graphics.DrawString(appo.PadLeft(11 - Len(appo)), F_12, Brushes.Black, Col4, Pt_Y)
+                e.Graphics.DrawString(appo.PadLeft(11), F_12, Brushes.Black, Col4, Pt_Y)
                 Pt_Y = Pt_Y + F_12.GetHeight
                 ' The flag from the last iteration decides whether another page follows: it does
-                ' only if the page's last index was still a real row.
-                e.HasMorePages = True
+                ' only if a real row follows the page's last index.
+                e.HasMorePages = i + 1 < bds.Count
             Else
                 e.HasMorePages = False
             End If
         Next
         ' After the loop, i is one past the page's last index; with 77 rows the last page ends
-        ' with i = 100 > 77, so the grand total is drawn under the rows.
-        If i > bds.Count Then
+        ' with i = 100 >= 77, so the grand total is drawn under the rows.
+        If i >= bds.Count Then
             e.Graphics.DrawLine(Pens.Black, Col4, Pt_Y + 10, Col4 + 70, Pt_Y + 10)
             e.Graphics.DrawString("TOTALE ", _
                 F_12_n, Brushes.Black, 580, Pt_Y + 20)
@@ -169,6 +169,10 @@ Public Class Form1
         Subtotale1 = Subtotale1 + valorepagina
         e.Graphics.DrawString("Subtotale " & Subtotale1, _
                 F_16_n, Brushes.Black, Col1, Col3 + 400)
+        Titolo.Dispose()
+        F_16_n.Dispose()
+        F_12_n.Dispose()
+        F_12.Dispose()
 
     End Sub
 

@@ -28,8 +28,6 @@ Public Class StampaReport
         Dim cn As New OleDb.OleDbConnection(ConnString)
         cn.Open()
 
-        IdRecordCorr = 247
-
         'Comandi SQL per prelevare le info sull'arredo
         sqlArredo = "SELECT Arredo,ValorePerPezzo, QtaArredo FROM qryRecordsDettaglio WHERE tblRecords.idRecord = ? AND tblDettaglio.Arredo<>''"
         dtsArredo = New DataSet("qryRecordsDettaglio")
@@ -113,7 +111,7 @@ Public Class StampaReport
 
         ' The bounds are evaluated once, so each page covers 25 rows. Page 1 uses rows 0 to 24 and
         ' leaves i at 25, where page 2 starts. HasMorePages ends up with the value from the last
-        ' pass, so it stays True only if row i+24 exists.
+        ' pass, so it stays True only if a row follows row i+24.
         For i = i To i + 24
             If i < bdsArredo.Count Then
                 righe = dtsArredo.Tables("qryRecordsDettaglio").Rows(i).Item(0)
@@ -128,7 +126,7 @@ Public Class StampaReport
                 ' Each row moves down by one line of the body font, starting at 340, just below
                 ' the headers drawn 20 units above.
                 pY = pY + fn4.GetHeight
-                e.HasMorePages = True
+                e.HasMorePages = i + 1 < bdsArredo.Count
             Else
                 e.HasMorePages = False
             End If
@@ -141,6 +139,10 @@ Public Class StampaReport
         ' BeginPrint does not reset somma, so it keeps adding page totals across pages and print
         ' jobs.
         somma = somma + totArredo
+        fn1.Dispose()
+        fn2.Dispose()
+        fn3.Dispose()
+        fn4.Dispose()
 
     End Sub
 

@@ -61,6 +61,8 @@ Public Class StampaTests
             Assert.AreEqual(Format(324, "#,##0.00"), .txtTotFormula.Text)
             Assert.AreEqual(1, Pagine(.PrintDocument1))
         End With
+        Forme.StampaReport.Show()
+        Assert.AreEqual(1, Forme.StampaReport.dtsArredo.Tables(0).Rows.Count)
         IdDettaglioCorr = Righe("SELECT MIN(idDettaglio) FROM tblDettaglio").Rows(0)(0)
         Forme.Progressiv_bar.ApriReport()
         Assert.AreEqual("{qryRecordsDettaglio.tblDettaglio.idDettaglio} = " & IdDettaglioCorr, Forme.StampaArredo.CrystalReportArredo.RecordSelectionFormula)
