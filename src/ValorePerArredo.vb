@@ -416,14 +416,19 @@ ErroreInserimentoNumeric:
 
         Dim objConn As New OleDb.OleDbConnection(ConnString)
         objConn.Open()
-        ' Validation happens after the connection is opened; on an empty combo or quantity the
-        ' method returns and nothing is inserted.
+        ' Validation happens after the connection is opened; on an empty combo, value or quantity
+        ' the method returns and nothing is inserted.
         If ComboArredo.Text = "" Then
             MsgBox("Selezionare un tipo di arredo")
             objConn.Close()
             Exit Sub
         End If
         Arredo = ComboArredo.Text
+        If txtValoreMJPezzo.Text = "" Then
+            MsgBox("Inserire il valore del carico di incendio specifico dell'arredo")
+            objConn.Close()
+            Exit Sub
+        End If
         ValorePerPezzo = txtValoreMJPezzo.Text
 
         If txtQta.Text = "" Then
@@ -532,6 +537,11 @@ ErroreInserimentoNumeric:
             Exit Sub
         End If
         MaterialeInDeposito = ComboMatDep.Text
+        If txtValoreMJm3.Text = "" Then
+            MsgBox("Inserire il valore del carico di incendio specifico della merce in deposito")
+            objConn.Close()
+            Exit Sub
+        End If
         ValorePerM3 = txtValoreMJm3.Text
 
         If txtQtaMerce.Text = "" Then

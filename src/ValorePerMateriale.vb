@@ -348,13 +348,17 @@ Public Class ValorePerMateriale
             ObjConn.Close()
             Exit Sub
         Else
-            ' Fields are checked in screen order (material, quantity, Psi, m), and the first empty
-            ' one stops the insert with its own message.
+            ' Fields are checked in screen order (material, value per kg, quantity, Psi, m), and the
+            ' first empty one stops the insert with its own message.
             Materiale = ComboMat.Text
         End If
 
-        ' The per-kg value is not checked here; it may be empty if its TextChanged handler blanked
-        ' it.
+        'Controllo che esista il valore per kg, che il suo TextChanged svuota sotto 1
+        If txtValorePerKg.Text = "" Then
+            MsgBox("Inserire il valore del carico di incendio specifico del materiale")
+            ObjConn.Close()
+            Exit Sub
+        End If
         ValorePerKg = txtValorePerKg.Text
 
         'Controllo che esista Qta 

@@ -192,6 +192,9 @@ Public Class CalcoloTests
             .ComboMat.SelectedIndex = -1
             .ComboMat.SelectedIndex = 0
             .Button2.PerformClick()
+            .txtValorePerKg.Text = ""
+            .txtQta.Text = "10"
+            .Button2.PerformClick()
             .cmdAvanti.PerformClick()
         End With
         Forme.ValorePerArredo.Show()
@@ -203,7 +206,7 @@ Public Class CalcoloTests
         Forme.FattoreRischio2.cmdAvanti.PerformClick()
         Forme.ElementiStrutturaliLigneiEsposti.Show()
         Forme.ElementiStrutturaliLigneiEsposti.cmdAvanti.PerformClick()
-        Assert.AreEqual({"Inserire la quantità dei materiali", "Inserire il valore dell'Area", "Inserire il valore dell'Area", "Selezionare una tipologia in elenco", "Scegliere la classe di rischio", "Scegliere il tipo di legno e inserire la superficie esposta"}, Messaggi.ToArray())
+        Assert.AreEqual({"Inserire la quantità dei materiali", "Inserire il valore del carico di incendio specifico del materiale", "Inserire il valore dell'Area", "Inserire il valore dell'Area", "Selezionare una tipologia in elenco", "Scegliere la classe di rischio", "Scegliere il tipo di legno e inserire la superficie esposta"}, Messaggi.ToArray())
         Assert.AreEqual(0, Righe("SELECT * FROM tblDettaglio").Rows.Count)
         Assert.IsFalse(Forme.FattoreRischio1.Visible Or Forme.FattoreProtezione.Visible Or Forme.TotaleFormula.Visible)
     End Sub
