@@ -135,7 +135,6 @@ Public Class FattoreRischio1
         Dim connLocale As New OleDb.OleDbConnection(ConnString)
         Dim querystring As String
         Dim comm As OleDb.OleDbCommand
-        Dim isOK As Boolean
 
         connLocale.Open()
 
@@ -154,9 +153,7 @@ Public Class FattoreRischio1
 
 
         Try
-            ' ExecuteNonQuery returns the affected row count; converting it to Boolean gives True
-            ' for any nonzero count. The connection is closed whatever the count.
-            isOK = comm.ExecuteNonQuery
+            comm.ExecuteNonQuery()
             connLocale.Close()
             AggiornaDatiFattoreRischio1 = True
 

@@ -352,7 +352,6 @@ L1:
         Conn.Open()
         Dim strSql As String
         Dim objCommand As OleDbCommand
-        Dim UpdateProg As Boolean
 
         strSql = "UPDATE tblRecords SET Professionista = @c, Citta = @d,Anagrafica = @e,TipoCalcolo = @f  WHERE idRecord = @g"
         objCommand = New OleDbCommand(strSql, Conn)
@@ -366,7 +365,7 @@ L1:
         ' Any database error is caught and reported with a generic message, and the caller then
         ' stays on this form.
         Try
-            UpdateProg = objCommand.ExecuteNonQuery()
+            objCommand.ExecuteNonQuery()
             Conn.Close()
             AggiornaDatiNuovoProgetto = True
         Catch ex As Exception

@@ -319,7 +319,7 @@ BadCredentials:
         cmd.Parameters.AddWithValue("@g", IdRecordCorr)
 
         Try
-            Dim rowsaffected As Boolean = (cmd.ExecuteNonQuery() <> 0)
+            cmd.ExecuteNonQuery()
             conn.Close()
             AggiornaDatiNuovoProgetto = True
 

@@ -155,7 +155,6 @@ ErroreInserimentoNumeric:
         End If
     End Sub
     Public Function AggiornaDatiArredoMaterInDep() As Boolean
-        Dim status As Boolean
         Call Connessione()
 
         Dim objConn As New OleDb.OleDbConnection(ConnString)
@@ -184,7 +183,7 @@ ErroreInserimentoNumeric:
         obj.Parameters.AddWithValue("@a", DensCarInc)
 
         Try
-            status = (obj.ExecuteNonQuery <> 0)
+            obj.ExecuteNonQuery()
             objConn.Close()
             AggiornaDatiArredoMaterInDep = True
 
@@ -228,12 +227,10 @@ ErroreInserimentoNumeric:
                     MsgBox("Inserimento effettuato con successo")
 
                     status = True
-                    objConn.Close()
                 End If
 
             Catch ex As Exception
                 MsgBox("Errore: il campo Attività e/o il campo Valore nominale del carico d'incendio sono vuoti")
-                objConn.Close()
             End Try
         Else
             MsgBox("Prego inserire il nuovo arredo e il valore del carico di incendio specifico .")
@@ -331,12 +328,10 @@ ErroreInserimentoNumeric:
                 If status = True Then
                     MsgBox("Inserimento effettuato con successo")
                     status = True
-                    objConn.Close()
                 End If
 
             Catch ex As Exception
                 MsgBox("Errore: il campo Merce in Deposito e/o il campo Valore nominale del carico d'incendio sono vuoti")
-                objConn.Close()
             End Try
         Else
             MsgBox("Prego inserire la nuova merce in deposito e il valore del carico di incendio specifico .")

@@ -329,11 +329,9 @@ L1:
                 If Ris = True Then
                     MsgBox("Inserimento effettuato con successo")
                     status = True
-                    Conn.Close()
                 End If
             Catch ex As Exception
                 MsgBox("Errore: il campo Attività e/o il campo Valore nominale del carico d'incendio sono vuoti")
-                Conn.Close()
             End Try
 
         End If
@@ -717,8 +715,9 @@ Gestione_Errore:
 
     ''' <summary>
     ''' Accepts values from 1 to 2 inclusive; anything else brings a warning and restores the
-    ''' fractile of the selected catalogue row (an empty box while no row is selected). Val stops at a comma, so '1,5' is checked as 1 and
-    ''' passes. e.Cancel stays False, so focus still moves on.
+    ''' fractile of the selected catalogue row (an empty box while no row is selected). Val stops
+    ''' at a comma, so '1,5' is checked as 1 and passes. e.Cancel stays False, so focus still moves
+    ''' on.
     ''' </summary>
     Private Sub txtFrattile_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtFrattile.Validating
 

@@ -118,11 +118,8 @@ Public Class ValorePerMateriale
         cmd.Parameters.AddWithValue("@ar", Area)
         cmd.Parameters.AddWithValue("@a", DensCarInc)
 
-        Dim exito As Boolean
         Try
-            ' ExecuteNonQuery returns the affected row count; converted to Boolean, any nonzero
-            ' count is True and zero is False.
-            exito = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
             'rimuove tutte le risorse allocate associate alla connessione e chiude tutti i reader aperti
             ObjConn.Close()
             AggiornaDatiMateriale = True
@@ -224,21 +221,17 @@ Public Class ValorePerMateriale
 
                     MsgBox("Inserimento effettuato con successo")
                     status = True
-
-                    'Chiude il db
-                    ObjConn.Close()
                 End If
 
             Catch ex As Exception
                 MsgBox("Errore: il campo Materiale e/o il campo Valore nominale del carico d'incendio sono vuoti")
-                ObjConn.Close() 'Chiude la connessione al db in caso di fallimento o errore
             End Try
 
         Else
             MsgBox("Prego inserire il nuovo materiale e il valore del carico di incendio specifico .") ' Se non inserisce il materiale o il valore nell'Input Box
 
         End If
-        ObjConn.Close()
+        ObjConn.Close() 'Chiude il db, anche in caso di fallimento o errore
 
         ' Runs whatever the insert's outcome, so the catalogue is reloaded even after an error or
         ' an empty input.

@@ -71,7 +71,6 @@ Public Class VisualizzaArredoMerci
                         ' still shows only the current record's rows.
                         Me.QryRecordsDettaglioTableAdapter.Fill(Me.AlleTecDataSet1.qryRecordsDettaglio)
 
-                        connection.Close()
                         CalcoloDensCarInc()
                         CalcoloDensCarIncArea()
                     End If

@@ -74,7 +74,6 @@ Public Class VisualizzaMateriali
                         ' ClearBeforeFill empties the table before the refill, and the binding source
                         ' keeps its filter, so the grid again shows only the current record's rows.
                         QryRecordsDettaglio2TableAdapter.Fill(Me.AlleTecDataSet2.qryRecordsDettaglio2)
-                        MyConnection.Close()
                         CalcoloDensCarInc()
                         CalcoloDensCarIncArea()
                     End If
