@@ -139,7 +139,7 @@ Partial Public Class AnteprimaStampaArredoMerci
     Public WithEvents lblLegnoCar As System.Windows.Forms.Label
     Public WithEvents Label62 As System.Windows.Forms.Label
 
-    Private Sub StampaArredoMerci_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AnteprimaStampaArredoMerci_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'text box popolate da query appena effettuata
 
@@ -241,7 +241,7 @@ Partial Public Class AnteprimaStampaArredoMerci
     ''' Runs on every repaint and draws a maroon rule across the form at y = 75, from x = 20 to x =
     ''' 670.
     ''' </summary>
-    Private Sub About_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub AnteprimaStampaArredoMerci_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         'traccio le 2 linee orizzontali
         Dim g As Graphics = Me.CreateGraphics

@@ -15,7 +15,7 @@ Partial Public Class AnteprimaStampaAttivita
     ''' Numeric values go through Format with "#,##0.00", which uses the current culture's
     ''' separators, so 1234.5 is shown as 1,234.50 on an English-culture machine.
     ''' </summary>
-    Private Sub StampaAttivita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AnteprimaStampaAttivita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '''''''''''''''''''''''''''''''AnteprimaRapporto stampato
 
@@ -76,7 +76,7 @@ Partial Public Class AnteprimaStampaAttivita
     ''' Runs on every repaint of the form, so the line is redrawn whenever the form is invalidated.
     ''' The coordinates are in client pixels: from x 20 to x 670 at y 75.
     ''' </summary>
-    Private Sub About_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub AnteprimaStampaAttivita_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         ' Questo codice utilizza l'oggetto Grafico per creare una linea
         ' orizzontale

@@ -21,7 +21,7 @@ Public Class StampaReport
     Public i As Integer
     Private somma As Double
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StampaReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Connessione()
 

@@ -115,7 +115,7 @@ L1:
     ''' reads up to the first character it cannot use and takes a period as the decimal sign, so
     ''' empty text or 'abc' becomes '0', '0.5' is blanked, and '12,5' counts as 12 and is kept.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMJm2.TextChanged
+    Private Sub txtValoreMJm2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMJm2.TextChanged
         On Error GoTo L1
         If Me.txtFrattile.Text <> "" And Me.txtValoreMJm2.Text <> "" Then
             ' If CType cannot convert either text, execution jumps to L1, which blanks the value

@@ -451,11 +451,11 @@ Public Class ValorePerMateriale
         End If
     End Sub
 
-    Private Sub FattorePsi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattorePsi.SelectedIndexChanged
+    Private Sub FattorePsi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattorePsi.SelectedIndexChanged
 
     End Sub
 
-    Private Sub FattoreM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattoreM.SelectedIndexChanged
+    Private Sub FattoreM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattoreM.SelectedIndexChanged
 
     End Sub
 

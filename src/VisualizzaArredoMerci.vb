@@ -5,7 +5,7 @@
 ' The table is then refilled, and CalcoloDensCarInc and CalcoloDensCarIncArea are called.
 Public Class VisualizzaArredoMerci
     Dim ra As Integer
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VisualizzaArredoMerci_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim IdRecord As Integer = IdRecordCorr
 

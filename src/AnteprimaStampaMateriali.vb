@@ -118,7 +118,7 @@ Partial Public Class AnteprimaStampaMateriali
 
     Public WithEvents Label19 As System.Windows.Forms.Label
 
-    Private Sub StampaMateriali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AnteprimaStampaMateriali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Connessione runs before ConnString is read, so the connection is built only after that
         ' call.
         Connessione()
