@@ -407,8 +407,7 @@ Partial Public Class AnteprimaStampaArredoMerci
                 If IntMerce = False Then
                     sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(1)
                     e.Graphics.DrawString(sData, fDett3, Brushes.Black, 50, 1050)
-                    Dim myStringSize As Size = TextRenderer.MeasureText(sData, fDett3)
-                    Dim Lenght1 As Integer = myStringSize.Width
+                    Dim Lenght1 As Integer = TextRenderer.MeasureText(sData, fDett3).Width
                     ' The city starts at x = 50, the comma at 45 + its measured width, and the
                     ' date at 60 + that width; a 80-unit-wide city puts the comma at 125 and the
                     ' date at 140.
@@ -416,11 +415,9 @@ Partial Public Class AnteprimaStampaArredoMerci
                     sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(2)
                     e.Graphics.DrawString(sData, fDett3, Brushes.Black, 60 + Lenght1, 1050)
                     e.Graphics.DrawString("Il professionista", fDett3, Brushes.Black, 600, 1025)
-                    Dim myStringSize1 As Size = TextRenderer.MeasureText("il professionista", fDett3)
-                    Dim Lenght2 As Integer = myStringSize1.Width
+                    Dim Lenght2 As Integer = TextRenderer.MeasureText("il professionista", fDett3).Width
                     sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(3)
-                    Dim myStringSize2 As Size = TextRenderer.MeasureText(sData, Fdett8)
-                    Dim Lenght3 As Integer = myStringSize2.Width
+                    Dim Lenght3 As Integer = TextRenderer.MeasureText(sData, Fdett8).Width
                     ' Centres the name under the "Il professionista" caption drawn at x = 600.
                     ' With a caption 90 wide and a name 150 wide, Delta = 75 − 45 = 30, so the
                     ' name starts at 570 and both centres fall at 645.
@@ -452,9 +449,7 @@ Partial Public Class AnteprimaStampaArredoMerci
     ''' Returns the size TextRenderer measures for the text in the given font.
     ''' </summary>
     Public Shared Function MeasureText(ByVal text As String, ByVal font As Font) As System.Drawing.Size
-        Dim size As Size = TextRenderer.MeasureText(text, font)
-
-        Return size
+        Return TextRenderer.MeasureText(text, font)
 
     End Function
 

@@ -80,12 +80,10 @@ Partial Public Class AnteprimaStampaAttivita
 
         ' Questo codice utilizza l'oggetto Grafico per creare una linea
         ' orizzontale
-        Dim g As Graphics
-        g = e.Graphics
         ' creo una penna di colore Maroon
         Dim p2 As New Pen(Color.Maroon)
         ' disegna una linea usando la penna
-        g.DrawLine(p2, 20, 75, 670, 75)
+        e.Graphics.DrawLine(p2, 20, 75, 670, 75)
         p2.Dispose()
 
     End Sub

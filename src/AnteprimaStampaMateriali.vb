@@ -255,21 +255,21 @@ Partial Public Class AnteprimaStampaMateriali
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim linea As Boolean
-        Dim arial As New Font("Swis721 BlkEx BT", 12)
-        Dim arial2 As New Font("Swis721 LtEx BT", 12, FontStyle.Bold)
-        Dim arial2sot As New Font("Swis721 LtEx BT", 12, FontStyle.Underline)
+        Dim fTitolo As New Font("Swis721 BlkEx BT", 12)
+        Dim fIntestazione As New Font("Swis721 LtEx BT", 12, FontStyle.Bold)
+        Dim fColonne As New Font("Swis721 LtEx BT", 12, FontStyle.Underline)
         Dim arial1 As New Font("Arial", 10)
-        Dim arial3 As New Font("Brush Script MT", 18, FontStyle.Italic)
-        Dim arial4 As New Font("Bell MT", 10, FontStyle.Bold)
-        Dim arial4_10 As New Font("Bell MT", 10, FontStyle.Regular)
-        Dim arial4_12 As New Font("Bell MT", 12, FontStyle.Bold)
+        Dim fSottotitolo As New Font("Brush Script MT", 18, FontStyle.Italic)
+        Dim fProgetto As New Font("Bell MT", 10, FontStyle.Bold)
+        Dim fPiede As New Font("Bell MT", 10, FontStyle.Regular)
+        Dim fFirma As New Font("Bell MT", 12, FontStyle.Bold)
         Dim somma As Double
         Dim n As String
         ' Rows start at y = 200, below the title, the project line and the list heading. Because y
         ' is an Integer, each font height added to it is rounded.
         Dim y As Integer = 200
-        e.Graphics.DrawString("Classificazione di resistenza al fuoco delle costruzioni", arial, Brushes.Black, 80, 40) 'stampa il testo
-        e.Graphics.DrawString("norme tecniche di prevenzione incendi", arial3, Brushes.Black, 300, 60)
+        e.Graphics.DrawString("Classificazione di resistenza al fuoco delle costruzioni", fTitolo, Brushes.Black, 80, 40) 'stampa il testo
+        e.Graphics.DrawString("norme tecniche di prevenzione incendi", fSottotitolo, Brushes.Black, 300, 60)
 
         e.Graphics.DrawString("Progetto: ", arial1, Brushes.Black, 30, 98) 'stampa il testo
         e.Graphics.DrawLine(Pens.Black, 30, 115, 780, 115) '  disegna la linea
@@ -277,9 +277,9 @@ Partial Public Class AnteprimaStampaMateriali
         ' The project name is read from column 0 of the first row of the project dataset, the
         ' same row used for every footer field.
         n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(0)
-        e.Graphics.DrawString(n, arial4, Brushes.Black, 100, 98)
+        e.Graphics.DrawString(n, fProgetto, Brushes.Black, 100, 98)
 
-        e.Graphics.DrawString("Elenco di materiali inseriti nella sommatoria", arial2, Brushes.Black, 200, 130)
+        e.Graphics.DrawString("Elenco di materiali inseriti nella sommatoria", fIntestazione, Brushes.Black, 200, 130)
 
         ' linea starts False on each page, so the column headings are drawn once, above the first
         ' material row of that page.
@@ -290,16 +290,16 @@ Partial Public Class AnteprimaStampaMateriali
         For i = i To (i + 37)
             If i < bdsMateriale.Count Then
                 If linea = False Then
-                    e.Graphics.DrawString("Tipo di materiale", arial2sot, Brushes.Black, 50, y)
+                    e.Graphics.DrawString("Tipo di materiale", fColonne, Brushes.Black, 50, y)
 
                     ' ***************************************************************
-                    e.Graphics.DrawString("[MJ/Kg]", arial2sot, Brushes.Black, 500, y)
+                    e.Graphics.DrawString("[MJ/Kg]", fColonne, Brushes.Black, 500, y)
                     '**************************************************************
-                    e.Graphics.DrawString("Qtà [Kg]", arial2sot, Brushes.Black, 650, y)
+                    e.Graphics.DrawString("Qtà [Kg]", fColonne, Brushes.Black, 650, y)
 
 
-                    e.Graphics.DrawString("Y", arial2sot, Brushes.Black, 660, y)
-                    e.Graphics.DrawString("m", arial2sot, Brushes.Black, 670, y)
+                    e.Graphics.DrawString("Y", fColonne, Brushes.Black, 660, y)
+                    e.Graphics.DrawString("m", fColonne, Brushes.Black, 670, y)
 
                     linea = True
                     ' Each heading and each material row moves y down by two line heights.
@@ -345,26 +345,23 @@ Partial Public Class AnteprimaStampaMateriali
                     ' right.
                     n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(1)
                     e.Graphics.DrawString(n, arial1, Brushes.Black, 50, 1050)
-                    Dim asize2 As Size = TextRenderer.MeasureText(n, arial1)
-                    Dim awidth2 As Integer = asize2.Width
+                    Dim awidth2 As Integer = TextRenderer.MeasureText(n, arial1).Width
                     e.Graphics.DrawString(",", arial1, Brushes.Black, awidth2 + 45, 1050)
                     n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(2)
                     e.Graphics.DrawString(n, arial1, Brushes.Black, awidth2 + 60, 1050)
 
                     'utilizzo width per calcolarmi centro testo
                     e.Graphics.DrawString("Il professionista", arial1, Brushes.Black, 600, 1025)    'stampa il testo
-                    Dim asize As Size = TextRenderer.MeasureText("il professionista", arial1)
-                    Dim awidth As Integer = asize.Width
+                    Dim awidth As Integer = TextRenderer.MeasureText("il professionista", arial1).Width
                     Dim amp As Double
                     n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(3)
-                    Dim asize1 As Size = TextRenderer.MeasureText(n, arial4_12)
-                    Dim awidth1 As Integer = asize1.Width
+                    Dim awidth1 As Integer = TextRenderer.MeasureText(n, fFirma).Width
 
                     ' amp is half the width difference, so the name shares its centre with the
                     ' label drawn at x = 600. For example, a label 100 wide and a name 160 wide
                     ' give amp = 30, so the name is drawn at 570, and both are centred on 650.
                     amp = awidth1 / 2 - awidth / 2
-                    e.Graphics.DrawString(n, arial4_12, Brushes.Black, 600 - amp, 1050)
+                    e.Graphics.DrawString(n, fFirma, Brushes.Black, 600 - amp, 1050)
 
                     pag = True
 
@@ -377,12 +374,12 @@ Partial Public Class AnteprimaStampaMateriali
         e.Graphics.DrawLine(Pens.Black, 20, 1090, 800, 1090)
 
         n = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(4)
-        e.Graphics.DrawString(n, arial4_10, Brushes.Black, 20, 1090)
+        e.Graphics.DrawString(n, fPiede, Brushes.Black, 20, 1090)
 
         ' Each page increments pagina before printing it, so numbering starts at 1 after the reset
         ' in BeginPrint.
         pagina = pagina + 1
-        e.Graphics.DrawString("Pagina " & pagina, arial4_10, Brushes.Black, 730, 1120)    'stampa il testo
+        e.Graphics.DrawString("Pagina " & pagina, fPiede, Brushes.Black, 730, 1120)    'stampa il testo
         d = d + somma
     End Sub
 

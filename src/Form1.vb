@@ -80,7 +80,7 @@ Public Class Form1
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         'dichiarazione font
         Dim Titolo As New Font("Arial Black", 18)
-        Dim F_16_n As New Font("Arial", 18, FontStyle.Bold)
+        Dim F_18_n As New Font("Arial", 18, FontStyle.Bold)
         Dim F_12_n As New Font("Arial", 12, FontStyle.Bold)
         Dim F_12 As New Font("Arial", 12)
         Dim valorepagina As Double
@@ -109,7 +109,7 @@ Public Class Form1
         e.Graphics.DrawLine(Pens.Red, _
             Col1, Col2 + 70, Col3 + 250, Col2 + 70)
         e.Graphics.DrawString("ELENCO LISTINO VENDITA", _
-            F_16_n, Brushes.Black, Col1, 250)
+            F_18_n, Brushes.Black, Col1, 250)
 
         ' Intestazione campi  - c
         e.Graphics.DrawString("Cod.", F_12_n, Brushes.Black, Col1, 300)
@@ -162,15 +162,15 @@ Public Class Form1
         pagina = pagina + 1
 
         e.Graphics.DrawString("Pagina " & pagina, _
-                    F_16_n, Brushes.Black, 600, Col3 + 350)
+                    F_18_n, Brushes.Black, 600, Col3 + 350)
         e.Graphics.DrawString("Valore della pagina " & valorepagina, _
-                    F_16_n, Brushes.Black, Col1, Col3 + 350)
+                    F_18_n, Brushes.Black, Col1, Col3 + 350)
         ' The running total is carried to the next page through the Static variable.
         Subtotale1 = Subtotale1 + valorepagina
         e.Graphics.DrawString("Subtotale " & Subtotale1, _
-                F_16_n, Brushes.Black, Col1, Col3 + 400)
+                F_18_n, Brushes.Black, Col1, Col3 + 400)
         Titolo.Dispose()
-        F_16_n.Dispose()
+        F_18_n.Dispose()
         F_12_n.Dispose()
         F_12.Dispose()
 
