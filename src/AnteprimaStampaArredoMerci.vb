@@ -337,10 +337,10 @@ Partial Public Class AnteprimaStampaArredoMerci
         Dim fDett5 As Font = New Font("Bell MT", 10, FontStyle.Bold)
         Dim fDett7 As Font = New Font("Bell MT", 10, FontStyle.Regular)
         Dim Fdett8 As Font = New Font("Bell MT", 12, FontStyle.Bold)
-        ' KK and KM record whether the furniture or goods column headings are on this page yet, so
-        ' headings repeat on every page where a section appears. IntMerce keeps the place/date and
-        ' signature block to one drawing per page.
-        Dim KK, KM, IntMerce As Boolean
+        ' IntestazioneArredo and IntestazioneMerce record whether the furniture or goods column
+        ' headings are on this page yet, so headings repeat on every page where a section appears.
+        ' Chiusura keeps the place/date and signature block to one drawing per page.
+        Dim IntestazioneArredo, IntestazioneMerce, Chiusura As Boolean
         ' A per-page subtotal, added to SommaMerceArredo at the end of the page.
         Dim TotMerceArredo As Double
         Dim sData As String
@@ -354,17 +354,17 @@ Partial Public Class AnteprimaStampaArredoMerci
         e.Graphics.DrawString(sData, fDett5, Brushes.Black, 100, 98)
         e.Graphics.DrawString("Elenco di arredi e/o merci in deposito inseriti nella sommatoria", fDett2, Brushes.Black, 120, 130)
 
-        KM = False : KK = False
+        IntestazioneMerce = False : IntestazioneArredo = False
         ' The bounds are fixed on entry, so the loop covers i through i+37 and leaves i 38 higher.
         ' With 50 furniture and 10 goods rows, page 1 lists furniture 0–37; page 2 lists furniture
         ' 38–49, goods 0–9, and reaches the closing branch at index 60.
         For i = i To i + 37
             If i < bdsArredo.Count Then
-                If KK = False Then
+                If IntestazioneArredo = False Then
                     e.Graphics.DrawString("Arredo", fDett, Brushes.Black, 50, Ypos)
                     e.Graphics.DrawString("[MJ/pezzo]", fDett, Brushes.Black, 500, Ypos)
                     e.Graphics.DrawString("Qtà", fDett, Brushes.Black, 650, Ypos)
-                    KK = True : Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
+                    IntestazioneArredo = True : Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
                 End If
 
                 sData = dtsArredo.Tables("qryRecordsDettaglio").Rows(i).Item(0)
@@ -381,7 +381,7 @@ Partial Public Class AnteprimaStampaArredoMerci
                 ' reads goods row i − J; with 12 furniture rows, i = 12 reads goods row 0.
                 e.HasMorePages = True : J = i + 1
             ElseIf i < bdsMerce.Count + J Then
-                If KM = False Then
+                If IntestazioneMerce = False Then
                     ' Two blank line heights separate the goods heading from any furniture already
                     ' listed on the same page.
                     Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
@@ -389,7 +389,7 @@ Partial Public Class AnteprimaStampaArredoMerci
                     e.Graphics.DrawString("[MJ/m3]", fDett, Brushes.Black, 500, Ypos)
                     e.Graphics.DrawString("Qtà", fDett, Brushes.Black, 650, Ypos)
                     e.Graphics.DrawString("Imballo", fDett, Brushes.Black, 700, Ypos)
-                    KM = True : Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
+                    IntestazioneMerce = True : Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
                 End If
                 sData = dtsMerce.Tables("qryRecordsDettaglio").Rows(i - J).Item(0)
                 e.Graphics.DrawString(sData, fDett3, Brushes.Black, 50, Ypos)
@@ -402,9 +402,9 @@ Partial Public Class AnteprimaStampaArredoMerci
                 ' sData last held column 3, Imballo, so that value is what gets added here.
                 TotMerceArredo += sData
                 Ypos += fDett3.GetHeight() : Ypos += fDett3.GetHeight()
-                e.HasMorePages = True : IntMerce = False
+                e.HasMorePages = True : Chiusura = False
             Else : e.HasMorePages = False
-                If IntMerce = False Then
+                If Chiusura = False Then
                     sData = dtsDatiProg.Tables("qryRecordsDettaglio").Rows(0).Item(1)
                     e.Graphics.DrawString(sData, fDett3, Brushes.Black, 50, 1050)
                     Dim Lenght1 As Integer = TextRenderer.MeasureText(sData, fDett3).Width
@@ -423,7 +423,7 @@ Partial Public Class AnteprimaStampaArredoMerci
                     ' name starts at 570 and both centres fall at 645.
                     Dim Delta As Double = Lenght3 / 2 - Lenght2 / 2
                     e.Graphics.DrawString(sData, Fdett8, Brushes.Black, 600 - Delta, 1050)
-                    IntMerce = True
+                    Chiusura = True
                 End If
             End If
         Next

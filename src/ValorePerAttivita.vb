@@ -255,7 +255,7 @@ L1:
         Dim MyReader As OleDbDataReader
         Dim sql As String
         Dim ValoreNulloNomCarInc As Object
-        Dim ValoreNuloDescrizione As Object
+        Dim ValoreNulloDescrizione As Object
 
         sql = "SELECT idAttivita,Attivita,ValoreNomCarInc,Descrizione FROM tblAttivita where idAttivita = ?"
 
@@ -277,8 +277,8 @@ L1:
                     Me.txtValoreMJm2.Text = MyReader("ValoreNomCarInc")
                 End If
 
-                ValoreNuloDescrizione = IsDBNull(MyReader("Descrizione"))
-                If ValoreNuloDescrizione = True Then
+                ValoreNulloDescrizione = IsDBNull(MyReader("Descrizione"))
+                If ValoreNulloDescrizione = True Then
                     'annullo il valore della descrizione perchè non ho nessun valore, quindi sarà vuoto
                     Me.Nota.Text = ""
                 Else
