@@ -250,12 +250,12 @@ L1:
         Dim objAnswer As MsgBoxResult
         objAnswer = MsgBox("Confermi l'inserimento della nuova ragione sociale " & ComboAnagrafica.Text & "?", MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Inserimento nuova ragione sociale")
         If objAnswer = MsgBoxResult.Yes Then
-            Dim AddCitta As Boolean
+            Dim AddRagioneSociale As Boolean
             Dim objCommand As OleDbCommand
             objCommand = New OleDbCommand(strSql, Conn)
             objCommand.Parameters.AddWithValue("@c", AnagraficaCorr)
-            AddCitta = objCommand.ExecuteNonQuery()
-            If AddCitta Then
+            AddRagioneSociale = objCommand.ExecuteNonQuery()
+            If AddRagioneSociale Then
                 AggiornaComboAnagrafica()
                 Conn.Close()
             End If

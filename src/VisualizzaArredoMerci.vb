@@ -7,13 +7,11 @@ Public Class VisualizzaArredoMerci
     Dim ra As Integer
     Private Sub VisualizzaArredoMerci_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim IdRecord As Integer = IdRecordCorr
-
         Me.QryRecordsDettaglioTableAdapter.Fill(Me.AlleTecDataSet1.qryRecordsDettaglio)
         Try
             ' The filter is a DataView expression over the rows already loaded; if setting it
             ' throws, the empty filter in the Catch leaves every row visible.
-            QryRecordsDettaglioBindingSource.Filter = "tblRecords_idRecord = " & IdRecord
+            QryRecordsDettaglioBindingSource.Filter = "tblRecords_idRecord = " & IdRecordCorr
         Catch ex As Exception
             QryRecordsDettaglioBindingSource.Filter = ""
         End Try

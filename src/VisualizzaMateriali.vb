@@ -5,12 +5,11 @@
 ' calculations.
 Public Class VisualizzaMateriali
     Private Sub VisualizzaMateriali_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim myId = IdRecordCorr
         Me.QryRecordsDettaglio2TableAdapter.Fill(Me.AlleTecDataSet2.qryRecordsDettaglio2)
         Try
             ' If setting the filter throws, the catch clears it, so the grid shows every filled
             ' row rather than none.
-            Me.QryRecordsDettaglio2BindingSource.Filter = "tblRecords_idRecord = " & myId
+            Me.QryRecordsDettaglio2BindingSource.Filter = "tblRecords_idRecord = " & IdRecordCorr
 
         Catch ex As Exception
             Me.QryRecordsDettaglio2BindingSource.Filter = ""
